@@ -1,0 +1,263 @@
+Imports System.Data.SqlClient
+Imports System.Data.Common
+
+''' <summary>
+''' Form for registering or editing one tube. Whether it adds or edits depends only on the caption:
+''' "Nuevo Tubo" adds, any other caption edits the record whose id is in Label17.
+''' </summary>
+Public Class NuevoTubo
+    ''' <summary>
+    ''' Per-anode A to E values start at zero and stay zero unless their anode/filter button is
+    ''' pressed before saving.
+    ''' </summary>
+    Dim vara As Decimal, varb As Decimal, varc As Decimal, fdd As Decimal, bsf As Decimal, dpfc As Decimal, sid As Decimal, vacio As Decimal, vara1 As Decimal, varb1 As Decimal, varc1 As Decimal
+    Dim vara2 As Decimal, varb2 As Decimal, varc2 As Decimal, vara3 As Decimal, varb3 As Decimal, varc3 As Decimal, vara4 As Decimal, varb4 As Decimal, varc4 As Decimal
+    Dim vara5 As Decimal, varb5 As Decimal, varc5 As Decimal, vara6 As Decimal, varb6 As Decimal, varc6 As Decimal
+    Dim vard1 As Decimal, vare1 As Decimal, vard2 As Decimal, vare2 As Decimal, vard3 As Decimal, vare3 As Decimal, vard4 As Decimal, vare4 As Decimal
+    Dim vard5 As Decimal, vare5 As Decimal, vard6 As Decimal, vare6 As Decimal
+    Dim nombre As String
+
+    ''' <summary>
+    ''' Sede and empresa fill GarrariaDataSet1, while tubo, marca and equipo fill GarrariaDataSet, so the
+    ''' two pairs of combos never share a table.
+    ''' </summary>
+    Private Sub NuevoTubo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'Llamada de método para el llenado de combobox con Sedes.
+        Me.SedeTableAdapter.Fill(Me.GarrariaDataSet1.sede)
+        Me.EmpresaTableAdapter.Fill(Me.GarrariaDataSet1.empresa)
+        Me.TuboTableAdapter.Fill(Me.GarrariaDataSet.tubo)
+        Me.MarcaTableAdapter.Fill(Me.GarrariaDataSet.marca)
+        Me.EquipoTableAdapter.Fill(Me.GarrariaDataSet.equipo)
+
+    End Sub
+    Private Sub Agregar()
+        vacio = 0
+        ' Blank calibration fields are written back as "0" so the conversions below do not throw.
+        ' A field holding only spaces is not blank here and still fails.
+        If TextBox3.Text = "" Then TextBox3.Text = "0"
+        If TextBox4.Text = "" Then TextBox4.Text = "0"
+        If TextBox5.Text = "" Then TextBox5.Text = "0"
+        If TextBox6.Text = "" Then TextBox6.Text = "0"
+        If TextBox7.Text = "" Then TextBox7.Text = "0"
+        If TextBox8.Text = "" Then TextBox8.Text = "0"
+        If TextBox9.Text = "" Then TextBox9.Text = "0"
+        'Asignación de valor textBox a cada variable
+        vara = Convert.ToDecimal(TextBox6.Text)
+        varb = Convert.ToDecimal(TextBox4.Text)
+        varc = Convert.ToDecimal(TextBox5.Text)
+        fdd = Convert.ToDecimal(TextBox8.Text)
+        dpfc = Convert.ToDecimal(TextBox3.Text)
+        bsf = Convert.ToDecimal(TextBox7.Text)
+        sid = Convert.ToDecimal(TextBox9.Text)
+        ' Display name is brand, model and serial joined by single spaces, e.g. "X", "M", "123"
+        ' gives "X M 123".
+        nombre = ComboBox1.Text & " " & TextBox2.Text & " " & TextBox1.Text
+        ' The three vacio arguments always send zero for those columns.
+        TuboTableAdapter.AgregarTubo(TextBox1.Text, TextBox2.Text, vara, varb, varc, vacio, vacio, vacio, fdd, bsf, dpfc, ComboBox1.Text, ComboBox2.Text, sid, nombre, vara1, varb1, varc1, vara2, varb2, varc2, vara3, varb3, varc3, vara4, varb4, varc4, vara5, varb5, varc5, vara6, varb6, varc6, vard1, vare1, vard2, vare2, vard3, vare3, vard4, vare4, vard5, vare5, vard6, vare6)
+        MsgBox("Tubo agregado correctamente", MsgBoxStyle.Information, "Nuevo Tubo")
+    End Sub
+    Private Sub Editar()
+        vacio = 0
+        If TextBox3.Text = "" Then TextBox3.Text = "0"
+        If TextBox4.Text = "" Then TextBox4.Text = "0"
+        If TextBox5.Text = "" Then TextBox5.Text = "0"
+        If TextBox6.Text = "" Then TextBox6.Text = "0"
+        If TextBox7.Text = "" Then TextBox7.Text = "0"
+        If TextBox8.Text = "" Then TextBox8.Text = "0"
+        If TextBox9.Text = "" Then TextBox9.Text = "0"
+        'Asignación de valor textBox a cada variable
+        vara = Convert.ToDecimal(TextBox6.Text)
+        varb = Convert.ToDecimal(TextBox4.Text)
+        varc = Convert.ToDecimal(TextBox5.Text)
+        fdd = Convert.ToDecimal(TextBox8.Text)
+        dpfc = Convert.ToDecimal(TextBox3.Text)
+        bsf = Convert.ToDecimal(TextBox7.Text)
+        sid = Convert.ToDecimal(TextBox9.Text)
+        nombre = ComboBox1.Text & " " & TextBox2.Text & " " & TextBox1.Text
+        Try
+            ' Argument order differs from AgregarTubo: bsf and dpfc come before fdd, and the
+            ' per-anode values are grouped by letter (all A, then all B, ...). Label17 must hold
+            ' an integer id or CInt throws outside this Try.
+            TuboTableAdapter.ActualizarTubo(TextBox1.Text, TextBox2.Text, vara, varb, varc, vacio, vacio, vacio, bsf, dpfc, ComboBox1.Text, ComboBox2.Text, fdd, sid, nombre, vara1, vara2, vara3, vara4, vara5, vara6, varb1, varb2, varb3, varb4, varb5, varb6, varc1, varc2, varc3, varc4, varc5, varc6, vard1, vard2, vard3, vard4, vard5, vard6, vare1, vare2, vare3, vare4, vare5, vare6, CInt(Label17.Text))
+            MsgBox("Tubo agregado correctamente", MsgBoxStyle.Information, "Nuevo Tubo")
+        Catch ex As Exception
+            MsgBox(ex.ToString, MsgBoxStyle.Critical, "Error")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The FDD, DPFC, BSF and SID fields and the per-anode values keep their contents, so the next
+    ''' record reuses them unless changed.
+    ''' </summary>
+    Private Sub Limpiar()
+        TextBox1.Text = ""
+        TextBox2.Text = ""
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        TextBox6.Text = ""
+        ComboBox1.Text = ""
+        ComboBox2.Text = ""
+        TextBox1.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the anode/filter buttons only for a mammography unit, written with or without the
+    ''' accent.
+    ''' </summary>
+    Private Sub MostrarOpciones()
+        If Label16.Text = "MAMOGRAFO" Or Label16.Text = "MAMÓGRAFO" Then
+            GroupBox2.Visible = True
+        Else
+            GroupBox2.Visible = False
+        End If
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+        If Me.Text = "Nuevo Tubo" Then
+            Agregar()
+        Else
+            Editar()
+        End If
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+        If Me.Text = "Nuevo Tubo" Then
+            Agregar()
+            Me.Close()
+        Else
+            Editar()
+            Me.Close()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Always adds, whatever the caption says.
+    ''' </summary>
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+        Agregar()
+        Limpiar()
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+        Limpiar()
+    End Sub
+
+    ''' <summary>
+    ''' Sites are reloaded for the nit shown in Label14, which is bound to the current company in
+    ''' EmpresaBindingSource.
+    ''' </summary>
+    Private Sub ComboBox5_TextChanged(sender As Object, e As EventArgs) Handles ComboBox5.TextChanged
+        Me.SedeTableAdapter.LlenarSede(Me.GarrariaDataSet1.sede, Label14.Text)
+    End Sub
+
+    Private Sub ComboBox5_Leave(sender As Object, e As EventArgs) Handles ComboBox5.Leave
+        Me.SedeTableAdapter.LlenarSede(Me.GarrariaDataSet1.sede, Label14.Text)
+    End Sub
+
+    Private Sub ComboBox5_Click(sender As Object, e As EventArgs) Handles ComboBox5.Click
+        Me.SedeTableAdapter.LlenarSede(Me.GarrariaDataSet1.sede, Label14.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Equipment is reloaded from the text typed or picked in the site combo.
+    ''' </summary>
+    Private Sub ComboBox4_TextChanged(sender As Object, e As EventArgs) Handles ComboBox4.TextChanged
+        Me.EquipoTableAdapter.LlenarEquipo(Me.GarrariaDataSet.equipo, ComboBox4.Text)
+    End Sub
+
+    Private Sub ComboBox4_Leave(sender As Object, e As EventArgs) Handles ComboBox4.Leave
+        Me.EquipoTableAdapter.LlenarEquipo(Me.GarrariaDataSet.equipo, ComboBox4.Text)
+    End Sub
+
+    Private Sub ComboBox4_Click(sender As Object, e As EventArgs) Handles ComboBox4.Click
+        Me.EquipoTableAdapter.LlenarEquipo(Me.GarrariaDataSet.equipo, ComboBox4.Text)
+    End Sub
+
+    Private Sub ComboBox2_Leave(sender As Object, e As EventArgs) Handles ComboBox2.Leave
+        ' Only the first 9 characters of the equipment name are compared, e.g. "MAMOGRAFO SALA 2"
+        ' gives "MAMOGRAFO", so the type must lead the name.
+        Label16.Text = RTrim(Mid(ComboBox2.Text, 1, 9))
+        Call MostrarOpciones()
+    End Sub
+
+    Private Sub ComboBox2_Click(sender As Object, e As EventArgs) Handles ComboBox2.Click
+        Label16.Text = RTrim(Mid(ComboBox2.Text, 1, 9))
+        Call MostrarOpciones()
+    End Sub
+
+    Private Sub ComboBox2_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedValueChanged
+        Label16.Text = RTrim(Mid(ComboBox2.Text, 1, 9))
+        Call MostrarOpciones()
+    End Sub
+
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+        Label16.Text = RTrim(Mid(ComboBox2.Text, 1, 9))
+        Call MostrarOpciones()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' Cancelling an InputBox returns an empty string, which throws FormatException. Values
+        ' already entered earlier in the same click are kept.
+        vara1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro MO/MO", "Variable A MO/MO", "0"))
+        varb1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro MO/MO", "Variable B MO/MO", "0"))
+        varc1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro MO/MO", "Variable C MO/MO", "0"))
+        vard1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL MO/MO", "Variable D MO/MO", "0"))
+        vare1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL MO/MO", "Variable E MO/MO", "0"))
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        vara2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro MO/RH", "Variable A MO/RH", "0"))
+        varb2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro MO/RH", "Variable B MO/RH", "0"))
+        varc2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro MO/RH", "Variable C MO/RH", "0"))
+        vard2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL MO/RH", "Variable D MO/RH", "0"))
+        vare2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL MO/RH", "Variable E MO/RH", "0"))
+
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        vara3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro RH/RH", "Variable A RH/RH", "0"))
+        varb3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro RH/RH", "Variable B RH/RH", "0"))
+        varc3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro RH/RH", "Variable C RH/RH", "0"))
+        vard3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL RH/RH", "Variable D RH/RH", "0"))
+        vare3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL RH/RH", "Variable E RH/RH", "0"))
+
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        vara4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro RH/AL", "Variable A RH/AL", "0"))
+        varb4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro RH/AL", "Variable B RH/AL", "0"))
+        varc4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro RH/AL", "Variable C RH/AL", "0"))
+        vard4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL RH/AL", "Variable D RH/AL", "0"))
+        vare4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL RH/AL", "Variable E RH/AL", "0"))
+
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        vara5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro W/RH", "Variable A W/RH", "0"))
+        varb5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro W/RH", "Variable B W/RH", "0"))
+        varc5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro W/RH", "Variable C W/RH", "0"))
+        vard5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL W/RH", "Variable D W/RH", "0"))
+        vare5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL W/RH", "Variable E W/RH", "0"))
+
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        vara6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro W/AG", "Variable A W/AG", "0"))
+        varb6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro W/AG", "Variable B W/AG", "0"))
+        varc6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro W/AG", "Variable C W/AG", "0"))
+        vard6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL W/AG", "Variable D W/AG", "0"))
+        vare6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL W/AG", "Variable E W/AG", "0"))
+
+    End Sub
+
+    ''' <summary>
+    ''' Runs on every close, including after saving, and shows the tube list as a child of the main
+    ''' window.
+    ''' </summary>
+    Private Sub NuevoTubo_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        Dim frm As Tubos = Tubos.Instance()
+        frm.MdiParent = My.Forms.Principal
+        frm.Show()
+    End Sub
+End Class
