@@ -30,9 +30,9 @@ Public Class NuevoPac
             ' The editors below are copied from those labels, so this call must come first.
             Me.PacienteTableAdapter.ConsultarPaciente(Me.GarrariaDataSet.paciente, nombre)
             ComboBox1.Text = Label5.Text
-            NuevoProc.Label75.Text = Label5.Text
+            NuevoProc.Label75.Text = Label6.Text
             TextBox1.Text = Label6.Text
-            NuevoProc.Label76.Text = Label6.Text
+            NuevoProc.Label76.Text = Label7.Text
             TextBox2.Text = Label7.Text
             ComboBox2.Text = Label10.Text
 

@@ -3171,7 +3171,7 @@ Partial Class NuevoProc
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(91, 21)
         Me.ComboBox4.TabIndex = 158
-        Me.ComboBox4.ValueMember = "codigo"
+        Me.ComboBox4.ValueMember = "cod_cup"
         Me.ComboBox4.Visible = False
         '
         'Cups_equiposTableAdapter
