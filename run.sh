@@ -4,6 +4,6 @@ set -euo pipefail
 cd "$(dirname "$0")"
 source ./deps.sh
 exe=src/bin/Release/net48/SOLDERIO.exe
-[ -f "$exe" ] || dotnet build src/SOLDERIO.vbproj -c Release -nologo -v q
+dotnet build src/SOLDERIO.vbproj -c Release -nologo -v q
 export MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then exec mono "$exe"; else exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$exe"; fi
