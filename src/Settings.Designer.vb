@@ -2,12 +2,13 @@ Option Strict On
 Option Explicit On
 
 
+Namespace My
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "15.9.0.0"),  _
  Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
-Friend NotInheritable Class Settings
+Friend NotInheritable Class MySettings
     Inherits Global.System.Configuration.ApplicationSettingsBase
     
-    Private Shared defaultInstance As Settings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New Settings()),Settings)
+    Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()),MySettings)
     
 #Region "My.Settings Auto-Save Functionality"
 #If _MyType = "WindowsForms" Then
@@ -24,7 +25,7 @@ Friend NotInheritable Class Settings
 #End If
 #End Region
     
-    Public Shared ReadOnly Property [Default]() As Settings
+    Public Shared ReadOnly Property [Default]() As MySettings
         Get
             
 #If _MyType = "WindowsForms" Then
@@ -63,3 +64,17 @@ Friend NotInheritable Class Settings
         End Get
     End Property
 End Class
+
+<Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+ Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+ Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+Friend Module MySettingsProperty
+    
+    <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+    Friend ReadOnly Property Settings() As Global.SOLDERIO.My.MySettings
+        Get
+            Return Global.SOLDERIO.My.MySettings.Default
+        End Get
+    End Property
+End Module
+End Namespace
