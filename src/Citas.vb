@@ -18,6 +18,16 @@ Public Class Citas
         Return frmInstance
     End Function
 
+    Private Sub Citas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.ResourcesTableAdapter.Fill(Me.GarrariaDataSet.Resources)
+        Me.AppointmentsTableAdapter.Fill(Me.GarrariaDataSet.Appointments)
+    End Sub
+
+    ' The scheduler writes an appointment into the table only when AgendarCita returns OK.
+    Private Sub SchedulerStorage1_AppointmentsChanged(sender As Object, e As PersistentObjectsEventArgs) Handles SchedulerStorage1.AppointmentsInserted, SchedulerStorage1.AppointmentsChanged
+        Me.AppointmentsTableAdapter.Update(Me.GarrariaDataSet.Appointments)
+    End Sub
+
     Private Sub SchedulerControl1_EditAppointmentFormShowing(sender As Object, e As AppointmentFormEventArgs) Handles SchedulerControl1.EditAppointmentFormShowing
         Dim scheduler As SchedulerControl = DirectCast(sender, SchedulerControl)
         Dim form As New AgendarCita(scheduler, e.Appointment, e.OpenRecurrenceForm)
