@@ -17,7 +17,8 @@ Public Class NewTurno
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
 
         Try
-            ' Only a confirmation message is shown here; no turno row is written.
+            ' Writes the shift (today, the two times, this technologist, equipment and site), then confirms.
+            Me.TurnoTableAdapter.AgregarTurno(Label6.Text, TextEdit1.Time.ToShortTimeString, TimeEdit1.Time.ToShortTimeString, Label3.Text, ComboBox1.Text, Label4.Text)
             MsgBox("Turno agregado correctamente", MsgBoxStyle.Information, "Nuevo Turno")
 
         Catch ex As Exception

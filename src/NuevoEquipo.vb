@@ -37,7 +37,7 @@ Public Class NuevoEquipo
         Me.EquipoTableAdapter.AgregarEquipo(n, Me.TextBox1.Text, Me.TextBox3.Text, Me.TextBox2.Text, Me.ComboBox1.Text, Me.ComboBox2.Text, Me.ComboBox3.Text, "", Me.ComboBox4.Text)
         Me.EquipoTableAdapter.Fill(Me.GarrariaDataSet.equipo)
 
-        Equipos.EquipoTableAdapter.Fill(Me.GarrariaDataSet.equipo)
+        Equipos.EquipoTableAdapter.Fill(Equipos.GarrariaDataSet.equipo)
         Equipos.GridView1.RefreshData()
         MsgBox("Equipo agregado correctamente", vbInformation, "Nuevo Equipo")
     End Sub
@@ -51,7 +51,7 @@ Public Class NuevoEquipo
             Me.EquipoTableAdapter.ActualizarEquipo(n, Me.TextBox1.Text, Me.TextBox3.Text, Me.TextBox2.Text, Me.TextBox5.Text, Me.TextBox4.Text, Me.ComboBox3.Text, Me.ComboBox4.Text, CInt(Me.Label10.Text))
             Me.EquipoTableAdapter.Fill(Me.GarrariaDataSet.equipo)
 
-            Equipos.EquipoTableAdapter.Fill(Me.GarrariaDataSet.equipo)
+            Equipos.EquipoTableAdapter.Fill(Equipos.GarrariaDataSet.equipo)
             Equipos.GridView1.RefreshData()
             MsgBox("Equipo editado correctamente", vbInformation, "Editar Equipo")
         Catch ex As Exception

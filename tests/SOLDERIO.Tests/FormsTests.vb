@@ -1,0 +1,185 @@
+' Login's refusals and role matrix, Principal's navigation and the list forms (Equipos, Licencia,
+' Informes, NewTurno), driven through their own buttons on the UI thread.
+Public Class FormsTests
+
+    Private Shared ReadOnly LicenseFiles As String() = {
+        Path.Combine(Application.StartupPath, "licencia.lic"), Application.StartupPath & "\licencia.lic"}
+
+    <Fact>
+    Public Sub Login_WithoutLicenceFile_AsksForActivationAndRefuses()
+        FreshDatabase()
+        Assert.DoesNotContain(LicenseFiles, AddressOf File.Exists)
+        RunUi(Sub()
+                  Dim l As New SOLDERIO.Login()
+                  l.Show()
+                  Pump()
+                  Dim button1 = Ctl(Of Button)(l, "Button1")
+                  Assert.Equal("ACTIVAR", button1.Text)
+                  Assert.True(Ctl(Of GroupBox)(l, "GroupBox1").Visible)
+                  Assert.Equal(File.ReadAllText("/etc/machine-id").Trim(), Ctl(Of TextBox)(l, "TextBox6").Text)
+
+                  Assert.Equal({"Debe diligenciar los datos de la empresa para realizar la activación"}, CloseMessages(AddressOf button1.PerformClick))
+
+                  ' A NIT with no licencia row: nothing to take an activation from.
+                  Ctl(Of TextBox)(l, "TextBox4").Text = "900123456"
+                  Ctl(Of TextBox)(l, "TextBox5").Text = "Clínica Prueba"
+                  CloseMessages(Sub() Record.Exception(AddressOf button1.PerformClick))
+                  Assert.Equal("ACTIVAR", button1.Text)
+                  Dim act As New SOLDERIO.garrariaDataSet.activacionesDataTable()
+                  Call New SOLDERIO.garrariaDataSetTableAdapters.activacionesTableAdapter().Fill(act)
+                  Assert.Equal(0, act.Rows.Count)
+
+                  ' Sign-in mode (as after an activation) with no update pending: empty fields get their messages.
+                  button1.Text = "INGRESAR"
+                  Ctl(Of Label)(l, "Label22").Text = Ctl(Of Label)(l, "Label24").Text
+                  Assert.Equal({"Debe digitar la identificación de la empresa"}, CloseMessages(AddressOf button1.PerformClick))
+                  Ctl(Of TextBox)(l, "TextBox3").Text = "900123456"
+                  Assert.Equal({"Nombre de usuario o contraseña incorrecto"}, CloseMessages(AddressOf button1.PerformClick))
+                  Assert.False(DefaultForm(Of SOLDERIO.Principal)().Visible)
+              End Sub)
+        Assert.DoesNotContain(LicenseFiles, AddressOf File.Exists)
+    End Sub
+
+    ' Login's role block runs after the credential check whatever its outcome, so a refused sign-in
+    ' (user "nadie") still shows which NavBar items each role gets; Principal itself stays closed.
+    <Theory>
+    <InlineData("ASISTENTE", "9")>
+    <InlineData("TECNOLOGO", "6")>
+    <InlineData("COORDINADOR", "3,6,9")>
+    <InlineData("SUPER COORDINADOR", "3,5,6,9,10,11,12,13")>
+    <InlineData("ADMINISTRADOR", "2,3,4,5,6,8,9,10,11,12,13")>
+    Public Sub Login_RoleBlock_SetsPrincipalItems(rol As String, visibles As String)
+        FreshDatabase()
+        RunUi(Sub()
+                  Dim l As New SOLDERIO.Login()
+                  Ctl(Of Label)(l, "Label6").Text = rol
+                  Ctl(Of TextBox)(l, "TextBox1").Text = "nadie"
+                  Assert.Equal({"Nombre de usuario o contraseña incorrecto"}, CloseMessages(Sub() CallMember(l, "IniciarSesion")))
+                  Dim p = DefaultForm(Of SOLDERIO.Principal)()
+                  Dim shown = Enumerable.Range(1, 13).Where(Function(i) Ctl(Of DevExpress.XtraNavBar.NavBarItem)(p, "NavBarItem" & i).Visible)
+                  Assert.Equal(visibles, String.Join(",", shown))
+                  Assert.True(Ctl(Of DevExpress.XtraBars.Ribbon.RibbonPageGroup)(p, "RibbonPageGroup5").Visible)
+                  Assert.False(p.Visible)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Principal_NavItem_OpensFormAsMdiChild()
+        FreshDatabase()
+        RunUi(Sub()
+                  Dim p As New SOLDERIO.Principal()
+                  Ctl(Of DevExpress.XtraBars.BarItem)(p, "BarUsuario").Caption = "admin"
+                  Ctl(Of DevExpress.XtraBars.BarItem)(p, "BarRol").Caption = "ADMINISTRADOR"
+                  Ctl(Of DevExpress.XtraBars.BarItem)(p, "BarEmpresa").Caption = "Clínica Prueba"
+                  Ctl(Of DevExpress.XtraBars.BarItem)(p, "BarSede").Caption = "Norte"
+                  p.Show()
+                  Pump()
+                  Dim item = Ctl(Of DevExpress.XtraNavBar.NavBarItem)(p, "NavBarItem2")
+                  Assert.Equal("Equipos", item.Caption)
+                  Ctl(Of DevExpress.XtraNavBar.NavBarGroup)(p, "NavBarGroup1").ItemLinks.First(Function(k) k.Item Is item).PerformClick()
+                  Pump()
+                  Dim child = p.MdiChildren.OfType(Of SOLDERIO.Equipos)().Single()
+                  Assert.Same(SOLDERIO.Equipos.Instance(), child)
+                  Assert.True(child.Visible)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Equipos_AddAndEditThroughNuevoEquipo_ShowInGrid()
+        FreshDatabase()
+        RunUi(Sub()
+                  Dim eq = SOLDERIO.Equipos.Instance()
+                  eq.Show()
+                  ClickItem(eq, "BarButtonItem2") ' Nuevo
+                  Dim ne = DefaultForm(Of SOLDERIO.NuevoEquipo)()
+                  Pump()
+                  Assert.Equal("Nuevo Equipo", ne.Text)
+                  Ctl(Of ComboBox)(ne, "ComboBox4").Text = "Clínica Prueba"
+                  Ctl(Of ComboBox)(ne, "ComboBox3").Text = "Norte"
+                  Ctl(Of ComboBox)(ne, "ComboBox2").Text = "RX"
+                  Ctl(Of ComboBox)(ne, "ComboBox1").Text = "ACME"
+                  Ctl(Of TextBox)(ne, "TextBox2").Text = "M1"
+                  Ctl(Of TextBox)(ne, "TextBox1").Text = "S-100"
+                  Ctl(Of TextBox)(ne, "TextBox3").Text = "Sala 1"
+                  Assert.Equal({"Equipo agregado correctamente"}, CloseMessages(Sub() ClickItem(ne, "BarButtonItem2"))) ' Guardar y Cerrar
+                  Pump()
+                  Dim grid = Ctl(Of Control)(eq, "GridControl1")
+                  Assert.Contains("RX ACME M1 S-100", GridCells(grid))
+                  Assert.Contains("Sala 1", GridCells(grid))
+
+                  ClickItem(eq, "BarButtonItem3") ' Editar: the focused (only) row
+                  ne = DefaultForm(Of SOLDERIO.NuevoEquipo)()
+                  Pump()
+                  Assert.Equal("Editar Equipo", ne.Text)
+                  Assert.Equal("S-100", Ctl(Of TextBox)(ne, "TextBox1").Text)
+                  Assert.Equal("RX", Ctl(Of TextBox)(ne, "TextBox4").Text)
+                  Assert.Equal("ACME", Ctl(Of TextBox)(ne, "TextBox5").Text)
+                  Ctl(Of TextBox)(ne, "TextBox2").Text = "M2"
+                  Assert.Equal({"Equipo editado correctamente"}, CloseMessages(Sub() ClickItem(ne, "BarButtonItem2")))
+                  Pump()
+                  Assert.Contains("RX ACME M2 S-100", GridCells(grid))
+                  Assert.DoesNotContain("M1", GridCells(grid))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewTurno_Guardar_WritesTurnoRow()
+        FreshDatabase()
+        Call New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter().AgregarEquipo("RX ACME M1 S-100", "S-100", "Sala 1", "M1", "ACME", "RX", "Norte", "", "Clínica Prueba")
+        RunUi(Sub()
+                  Ctl(Of DevExpress.XtraBars.BarItem)(DefaultForm(Of SOLDERIO.Principal)(), "BarSede").Caption = "Norte"
+                  Dim nt = DefaultForm(Of SOLDERIO.NewTurno)()
+                  nt.Show()
+                  Pump()
+                  Ctl(Of DevExpress.XtraEditors.TimeEdit)(nt, "TextEdit1").Time = #8:00:00 AM#
+                  Ctl(Of DevExpress.XtraEditors.TimeEdit)(nt, "TimeEdit1").Time = #2:00:00 PM#
+                  Assert.Equal("RX ACME M1 S-100", Ctl(Of ComboBox)(nt, "ComboBox1").Text)
+                  Assert.Equal({"Turno agregado correctamente"}, CloseMessages(Sub() ClickItem(nt, "BarButtonItem1")))
+                  Dim t As New SOLDERIO.garrariaDataSet.turnoDataTable()
+                  Call New SOLDERIO.garrariaDataSetTableAdapters.turnoTableAdapter().Fill(t)
+                  Dim r = t.Rows.Cast(Of DataRow)().Single()
+                  Assert.Equal(Now.ToShortDateString(), r("fecha"))
+                  Assert.Equal(#8:00:00 AM#.ToShortTimeString(), r("hora_inicio"))
+                  Assert.Equal(#2:00:00 PM#.ToShortTimeString(), r("hora_fin"))
+                  Assert.Equal(Ctl(Of Label)(nt, "Label3").Text, r("tecnico"))
+                  Assert.Equal("RX ACME M1 S-100", r("equipo"))
+                  Assert.Equal("Norte", r("sede"))
+              End Sub)
+    End Sub
+
+    ' No licencia row may be made (the licence stays in force), so the fresh table is listed empty.
+    <Fact>
+    Public Sub Licencia_ListsLicenciaRows()
+        FreshDatabase()
+        RunUi(Sub()
+                  Dim lic = DefaultForm(Of SOLDERIO.Licencia)()
+                  lic.Show()
+                  Pump()
+                  Dim dgv = Ctl(Of Control)(lic, "GridControl1").Controls.OfType(Of DataGridView)().Single()
+                  Assert.Contains("NIT", dgv.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText))
+                  Dim t As New SOLDERIO.garrariaDataSet.licenciaDataTable()
+                  Call New SOLDERIO.garrariaDataSetTableAdapters.licenciaTableAdapter().Fill(t)
+                  Assert.Equal(t.Rows.Count, dgv.Rows.Count)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Informes_VistaPrevia_OpensPreviewOfProcedimientos()
+        FreshDatabase()
+        Call New SOLDERIO.garrariaDataSetTableAdapters.procedimientoTableAdapter().AgregarProcedimiento(
+            "Ana Pérez", 52, "T1", "CC", "01/02/2024", "08:00", 1.25, "45", "", "0.35", "28", "60", "", "", "", "",
+            "Clínica Prueba", "Norte", "", "mGy", "DGM", "", "", "123", "MAMOGRAFO", "MAMOGRAFO ACME M1 S-1", "Luis", "F", "01", "02", "2024")
+        RunUi(Sub()
+                  Dim inf = DefaultForm(Of SOLDERIO.Informes)()
+                  inf.Show()
+                  Pump()
+                  Assert.Contains("Ana Pérez", GridCells(Ctl(Of Control)(inf, "GridControl1")))
+                  Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+                  ClickItem(inf, "BarButtonItem2") ' Vista Previa
+                  Pump()
+                  Dim preview = Application.OpenForms.Cast(Of Form)().Except(before).Single()
+                  Assert.True(preview.Visible)
+              End Sub)
+    End Sub
+
+End Class
