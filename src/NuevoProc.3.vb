@@ -5,7 +5,7 @@ Partial Public Class NuevoProc
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Me.estado = "REALIZADO"
-        GuardarProcedimiento()
+        If Not GuardarProcedimiento() Then Exit Sub
         MsgBox("Procedimiento guardado correctamente", vbInformation, "Guardar Procedimiento")
         SimpleButton1.Enabled = True
         ' Both choices are disabled after one save, so this form records the procedure once.
@@ -17,7 +17,7 @@ Partial Public Class NuevoProc
         Me.estado = "REPETIDO"
         ' A cancelled InputBox returns an empty string, and the save still runs.
         Me.motivo = InputBox("Ingrese el motivo por el cual se repetirá el procedimiento", "Repetir Procedimiento")
-        GuardarProcedimiento()
+        If Not GuardarProcedimiento() Then Exit Sub
         MsgBox("Repetición de procedimiento guardada correctamente", vbInformation, "Repetir Procedimiento")
         SimpleButton1.Enabled = True
         BarButtonItem1.Enabled = False
