@@ -10,7 +10,9 @@ Namespace Global.System.Diagnostics
                 .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .RedirectStandardError = True}
             Dim real = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process")
             Try
-                real.GetMethod("Start", New Type() {GetType(ProcessStartInfo)}).Invoke(Nothing, New Object() {info})
+                Dim started = real.GetMethod("Start", New Type() {GetType(ProcessStartInfo)}).Invoke(Nothing, New Object() {info})
+                ' A console fallback opener (www-browser) ends at the end of its input instead of waiting.
+                CType(real.GetProperty("StandardInput").GetValue(started), IO.StreamWriter).Close()
             Catch ex As Reflection.TargetInvocationException
             End Try
         End Sub

@@ -97,7 +97,7 @@ Namespace Global.DevExpress.XtraBars.Ribbon
         Public ReadOnly Property ExpandCollapseItem As New RibbonExpandCollapseItem
         Public Property MaxItemId As Integer
         Private ReadOnly _tabs As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 26, .Padding = New Padding(4, 2, 0, 0)}
-        Private ReadOnly _body As New Panel With {.Dock = DockStyle.Fill, .BackColor = Color.White}
+        Private ReadOnly _body As New Panel With {.Dock = DockStyle.Fill, .BackColor = Color.White, .AutoScroll = True}
         Private ReadOnly _w As DevExpress.Utils.DxWatcher
         Private _init As Integer, _selected As RibbonPage
 
@@ -162,7 +162,7 @@ Namespace Global.DevExpress.XtraBars.Ribbon
                 _tabs.Controls.Add(tab)
             Next
             If _selected Is Nothing Then Return
-            Dim x = 2, h = Math.Max(_body.Height - 4, 40)
+            Dim x = 2, h = Math.Max(_body.Height - 4 - SystemInformation.HorizontalScrollBarHeight, 40)
             For Each g In _selected.Groups.Where(Function(gr) gr.Visible)
                 Dim box As New GroupBox With {.Text = g.Text, .Location = New Point(x, 0), .Height = h}
                 Dim bx = 6
@@ -186,7 +186,7 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
         Protected Overrides Sub OnResize(e As EventArgs)
             MyBase.OnResize(e)
-            If _body IsNot Nothing AndAlso _body.Controls.Count > 0 AndAlso _body.Controls(0).Height <> Math.Max(_body.Height - 4, 40) Then Rebuild()
+            If _body IsNot Nothing AndAlso _body.Controls.Count > 0 AndAlso _body.Controls(0).Height <> Math.Max(_body.Height - 4 - SystemInformation.HorizontalScrollBarHeight, 40) Then Rebuild()
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
