@@ -218,16 +218,17 @@ Public Class Login
             If TextBox4.Text = "" And TextBox5.Text = "" Then
                 MsgBox("Debe diligenciar los datos de la empresa para realizar la activación", MsgBoxStyle.Critical, "Error")
             Else
-                If lblDisp.Text = "0" Then
+                If lblDisp.Text = "0" Or lblDisp.Text = "" Then
                     MsgBox("No posee licencias disponibles, por favor comuníquese con el distribuidor de esta aplicación para solicitar licencias disponibles", MsgBoxStyle.Exclamation, "Advertencia")
                 Else
+
+                    Dim escribir As New System.IO.StreamWriter(System.Windows.Forms.Application.StartupPath + "\licencia.lic")
 
                     Dim nueva As Integer = CInt(lblDisp.Text) - 1
 
                     ActivacionesTableAdapter.ActivarEquipo(TextBox4.Text, TextBox5.Text, TextBox6.Text, "1.0")
                     LicenciaTableAdapter.CambiarDisponible(nueva.ToString(), TextBox4.Text)
 
-                    Dim escribir As New System.IO.StreamWriter(System.Windows.Forms.Application.StartupPath + "\licencia.lic")
                     escribir.WriteLine(TextBox6.Text)
                     escribir.Close()
                     MsgBox("Este equipo fue activado correctamente", MsgBoxStyle.Information, "Activar Equipo")

@@ -20,10 +20,10 @@ Public Class FormsTests
 
                   Assert.Equal({"Debe diligenciar los datos de la empresa para realizar la activación"}, CloseMessages(AddressOf button1.PerformClick))
 
-                  ' A NIT with no licencia row: nothing to take an activation from.
+                  ' A NIT with no licencia row has no licences available.
                   Ctl(Of TextBox)(l, "TextBox4").Text = "900123456"
                   Ctl(Of TextBox)(l, "TextBox5").Text = "Clínica Prueba"
-                  CloseMessages(Sub() Record.Exception(AddressOf button1.PerformClick))
+                  Assert.StartsWith("No posee licencias disponibles", CloseMessages(AddressOf button1.PerformClick).Single())
                   Assert.Equal("ACTIVAR", button1.Text)
                   Dim act As New SOLDERIO.garrariaDataSet.activacionesDataTable()
                   Call New SOLDERIO.garrariaDataSetTableAdapters.activacionesTableAdapter().Fill(act)
