@@ -8,7 +8,7 @@ Public Class DataLayerTests
 
     ' Rows the program never inserts itself (sede, empresa, licencia, usuario) go in through the
     ' stand-in's own connection, reached as DbConnection (its type name also exists in System.Data).
-    Private Shared Sub Seed(sql As String, ParamArray values() As Object)
+    Friend Shared Sub Seed(sql As String, ParamArray values() As Object)
         Dim type = GetType(garrariaDataSet).Assembly.GetType("System.Data.OleDb.OleDbConnection")
         Using cn = CType(Activator.CreateInstance(type), Common.DbConnection)
             cn.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\garraria.accdb"

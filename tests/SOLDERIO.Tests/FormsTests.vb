@@ -147,6 +147,30 @@ Public Class FormsTests
               End Sub)
     End Sub
 
+    ' The picked technologist has no shift that day, so saving adds one and leaves the shift that
+    ' NuevoTur listed first (another technologist's) as it was.
+    <Fact>
+    Public Sub NuevoTur_Guardar_AddsShiftForPickedTechnologist()
+        FreshDatabase()
+        DataLayerTests.Seed("INSERT INTO usuario (usuario, [password], rol, empresa, sede, nombre, apellido) VALUES (?, ?, ?, ?, ?, ?, ?)",
+                            "ana", "1", "TECNOLOGO", "Clínica Prueba", "Norte", "Ana", "Ruiz")
+        Dim turnos As New SOLDERIO.garrariaDataSetTableAdapters.turnoTableAdapter()
+        turnos.AgregarTurno("1/2/2026", "07:00", "13:00", "Luis Paz", "RX ACME M1 S-100", "Sur")
+        RunUi(Sub()
+                  Dim nt = DefaultForm(Of SOLDERIO.NuevoTur)()
+                  nt.Show()
+                  Pump()
+                  CallMember(nt, "GridView1_Click", Nothing, EventArgs.Empty)
+                  Ctl(Of DevExpress.XtraEditors.TimeEdit)(nt, "TextEdit1").Time = #8:00:00 AM#
+                  Ctl(Of DevExpress.XtraEditors.TimeEdit)(nt, "TimeEdit1").Time = #4:00:00 PM#
+                  Assert.Equal({"Turno agregado correctamente"}, CloseMessages(Sub() ClickItem(nt, "BarButtonItem1")))
+              End Sub)
+        Dim t As New SOLDERIO.garrariaDataSet.turnoDataTable()
+        turnos.Fill(t)
+        Assert.Equal({"Luis Paz 07:00 13:00", "Ana Ruiz " & #8:00:00 AM#.ToShortTimeString() & " " & #4:00:00 PM#.ToShortTimeString()},
+                     t.Rows.Cast(Of DataRow)().Select(Function(r) r("tecnico") & " " & r("hora_inicio") & " " & r("hora_fin")))
+    End Sub
+
     ' No licencia row may be made (the licence stays in force), so the fresh table is listed empty.
     <Fact>
     Public Sub Licencia_ListsLicenciaRows()

@@ -6,6 +6,31 @@ Namespace Global.DevExpress.XtraBars.Ribbon
         Inherits System.Windows.Forms.Form
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
+
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            BlankWhenEmpty(Me)
+            MyBase.OnLoad(e)
+        End Sub
+
+        ' On .NET a text bound to a list with no rows shows empty; Mono's Binding keeps the last
+        ' value (or the designer text), and the forms test those labels for "" (no shift, no tube,
+        ' no code). This gives the bound text properties of the form the .NET behaviour.
+        Private Shared Sub BlankWhenEmpty(parent As Control)
+            For Each c As Control In parent.Controls
+                For Each b As Binding In c.DataBindings
+                    Dim bm = TryCast(b.BindingManagerBase, CurrencyManager)
+                    Dim p = System.ComponentModel.TypeDescriptor.GetProperties(c)(b.PropertyName)
+                    If bm Is Nothing OrElse p Is Nothing OrElse p.PropertyType IsNot GetType(String) Then Continue For
+                    Dim ctl = c
+                    Dim blank As EventHandler = Sub(s, ev) If bm.Count = 0 Then p.SetValue(ctl, "")
+                    AddHandler bm.ItemChanged, Sub(s, ev) blank(s, ev)
+                    AddHandler bm.CurrentChanged, blank
+                    AddHandler bm.ListChanged, Sub(s, ev) blank(s, ev)
+                    blank(Nothing, EventArgs.Empty)
+                Next
+                BlankWhenEmpty(c)
+            Next
+        End Sub
     End Class
 
     Public Class RibbonExpandCollapseItem
