@@ -79,12 +79,7 @@ Public Class GridTests
 
     ' Sets a caption of Principal's status items on the default instance Reportes reads.
     Private Shared Sub SetCaption(item As String, caption As String)
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
-        Dim asm = GetType(SOLDERIO.Reportes).Assembly
-        Dim forms = asm.GetType("SOLDERIO.My.MyProject").GetProperty("Forms", flags).GetValue(Nothing)
-        Dim principal = forms.GetType().GetProperty("Principal", flags).GetValue(forms)
-        Dim bar = CType(principal.GetType().GetProperty(item, flags).GetValue(principal), DevExpress.XtraBars.BarItem)
-        bar.Caption = caption
+        Ctl(Of DevExpress.XtraBars.BarItem)(DefaultForm(Of SOLDERIO.Principal)(), item).Caption = caption
     End Sub
 
     Private Shared Sub AddRow(t As DataTable, values As Dictionary(Of String, Object))

@@ -58,9 +58,7 @@ Public Module UiSupport
             End Try
         Next
         ' Setting a My.Forms property to Nothing disposes that default instance; the next use builds a new one.
-        Dim myProject = Type.GetType("SOLDERIO.My.MyProject, SOLDERIO")
-        If myProject Is Nothing Then Return
-        Dim forms = myProject.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
+        Dim forms = MyForms()
         For Each p In forms.GetType().GetProperties()
             If GetType(Form).IsAssignableFrom(p.PropertyType) AndAlso p.CanWrite Then
                 Try
@@ -156,9 +154,14 @@ Public Module UiSupport
 
     ''' <summary>The program's default instance of a form (My.Forms.X on the UI thread), as its code uses it.</summary>
     Public Function DefaultForm(Of T As Form)() As T
-        Dim myProject = Type.GetType("SOLDERIO.My.MyProject, SOLDERIO", True)
-        Dim forms = myProject.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
+        Dim forms = MyForms()
         Return DirectCast(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    ' The program's My.Forms object (Friend, so reached by reflection).
+    Private Function MyForms() As Object
+        Dim myProject = Type.GetType("SOLDERIO.My.MyProject, SOLDERIO", True)
+        Return myProject.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
     End Function
 
     ''' <summary>Clicks a ribbon item (BarButtonItem) of a form, by name.</summary>
