@@ -28,6 +28,8 @@ Public Class Notificaciones
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+        ' Label2 is bound to the focused notification's "ruta".
+        If Label2.Text <> "" Then System.Diagnostics.Process.Start(Label2.Text)
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick

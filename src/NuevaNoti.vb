@@ -73,7 +73,6 @@ Public Class NuevaNoti
             ComboBox5.Enabled = False
             ComboBox5.Text = Principal.BarEmpresa.Caption
             ComboBox4.Enabled = False
-            ComboBox4.Text = Principal.BarSede.Caption
         Else
             ComboBox5.Enabled = True
             ComboBox4.Enabled = True
@@ -83,6 +82,8 @@ Public Class NuevaNoti
         ' Label10 is bound to the current company's "nit", so sites are filtered by that value.
         ' This runs after the role block so a fixed company is the one used.
         SedeTableAdapter.LlenarSede(GarrariaDataSet.sede, Label10.Text)
+        ' The reload moves the site box to its first row, so a COORDINADOR's site is set after it.
+        If Principal.BarRol.Caption = "COORDINADOR" Then ComboBox4.Text = Principal.BarSede.Caption
 
 
     End Sub

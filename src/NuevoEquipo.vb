@@ -125,7 +125,6 @@ Public Class NuevoEquipo
             Cups_equiposTableAdapter.AgregarCupEqp(nombre, ComboBox5.Text, Label12.Text)
             MsgBox("CUPS agregado correctamente al equipo actual", vbInformation, "Agregar CUPS")
             ComboBox5.Text = ""
-            Label12.Text = ""
         Catch ex As Exception
             MsgBox(ex.ToString, vbCritical, "Error")
         End Try

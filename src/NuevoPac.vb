@@ -35,6 +35,7 @@ Public Class NuevoPac
             NuevoProc.Label76.Text = Label7.Text
             TextBox2.Text = Label7.Text
             ComboBox2.Text = Label10.Text
+            NuevoProc.Label146.Text = Label10.Text
 
 
             ' A row with no birth date leaves the label empty, and CDate on an empty string

@@ -5,6 +5,7 @@ Partial Public Class NuevoProc
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Me.estado = "REALIZADO"
+        Me.motivo = Nothing
         If Not GuardarProcedimiento() Then Exit Sub
         MsgBox("Procedimiento guardado correctamente", vbInformation, "Guardar Procedimiento")
         SimpleButton1.Enabled = True

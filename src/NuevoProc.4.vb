@@ -24,8 +24,11 @@ Partial Public Class NuevoProc
         For Each ctl As Control In New Control() {Label69, Label70, Label72, ComboBox3, TextEdit1, TimeEdit1}
             ctl.Visible = Not conTurno
         Next
-        ' Los manejadores de ComboBox3 cargan el tubo y los CUPS del equipo elegido.
-        If conTurno Then ComboBox3.SelectedValue = Label54.Text
+        ' La lista de equipos está oculta con turno: se elige su equipo y se recarga como al salir de ella.
+        If conTurno Then
+            ComboBox3.SelectedValue = Label54.Text
+            ComboBox3_Leave(ComboBox3, EventArgs.Empty)
+        End If
     End Sub
 
     Private Function EsMamografo() As Boolean
@@ -74,12 +77,18 @@ Partial Public Class NuevoProc
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
-        ' NuevoPac escribe el paciente consultado en Label75, Label76 y Label77.
+        ' NuevoPac escribe el paciente consultado en Label75, Label76, Label77 y Label146.
         Label75.Visible = True
         Label76.Visible = True
         Label77.Visible = True
+        Label146.Visible = True
         NuevoPac.MdiParent = Me.MdiParent
         NuevoPac.Show()
+    End Sub
+
+    Private Sub BarButtonItem7_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem7.ItemClick
+        NewTurno.MdiParent = Me.MdiParent
+        NewTurno.Show()
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem6.ItemClick
@@ -116,7 +125,7 @@ Partial Public Class NuevoProc
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Dim mamo As Boolean = EsMamografo(), tac As Boolean = EsTomografo()
-        ma = 0 : t = 0 : fsd = 0 : hvl = 0 : ctdivol = 0 : compresion = 0
+        ma = 0 : t = 0 : fsd = 0 : hvl = 0 : ctdivol = 0 : compresion = 0 : dpfc = 0 : fdd = 0
         If Not Leer(TextBox1.Text, "KV", kv) Then Exit Sub
         If ToggleSwitch1.IsOn Then
             If Not Leer(TextBox5.Text, "mAs", mas) Then Exit Sub

@@ -30,17 +30,18 @@ Public Class Tubos
     ''' row's Id, serial, marca, modelo and equipo into NuevoTubo.
     ''' </summary>
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+        NuevoTubo.Text = "Editar Tubo"
+        NuevoTubo.BarButtonItem3.Enabled = False
+        NuevoTubo.BarButtonItem4.Enabled = False
+
+        ' Load refills the brand and unit lists, so the fields are carried after it.
+        NuevoTubo.Show()
+
         NuevoTubo.Label17.Text = Label1.Text
         NuevoTubo.TextBox1.Text = Label2.Text
         NuevoTubo.ComboBox1.Text = Label3.Text
         NuevoTubo.TextBox2.Text = Label4.Text
         NuevoTubo.ComboBox2.Text = Label5.Text
-
-        NuevoTubo.Text = "Editar Tubo"
-        NuevoTubo.BarButtonItem3.Enabled = False
-        NuevoTubo.BarButtonItem4.Enabled = False
-
-        NuevoTubo.Show()
 
     End Sub
 

@@ -84,9 +84,19 @@ Public Class FormsTests
               End Sub)
     End Sub
 
+    ' Two companies with a site each; the unit is added for the second one.
+    Private Shared Sub SeedCompanies()
+        For Each row In {"Radiologia Norte|800|Sede Centro", "Clinica Sur|900|Sede Playa"}
+            Dim v = row.Split("|"c)
+            DataLayerTests.Seed("INSERT INTO empresa (nombre, nit) VALUES (?, ?)", v(0), v(1))
+            DataLayerTests.Seed("INSERT INTO sede (nombre, nit) VALUES (?, ?)", v(2), v(1))
+        Next
+    End Sub
+
     <Fact>
     Public Sub Equipos_AddAndEditThroughNuevoEquipo_ShowInGrid()
         FreshDatabase()
+        SeedCompanies()
         RunUi(Sub()
                   Dim eq = SOLDERIO.Equipos.Instance()
                   eq.Show()
@@ -94,8 +104,8 @@ Public Class FormsTests
                   Dim ne = DefaultForm(Of SOLDERIO.NuevoEquipo)()
                   Pump()
                   Assert.Equal("Nuevo Equipo", ne.Text)
-                  Ctl(Of ComboBox)(ne, "ComboBox4").Text = "Clínica Prueba"
-                  Ctl(Of ComboBox)(ne, "ComboBox3").Text = "Norte"
+                  Ctl(Of ComboBox)(ne, "ComboBox4").Text = "Clinica Sur"
+                  Ctl(Of ComboBox)(ne, "ComboBox3").Text = "Sede Playa"
                   Ctl(Of ComboBox)(ne, "ComboBox2").Text = "RX"
                   Ctl(Of ComboBox)(ne, "ComboBox1").Text = "ACME"
                   Ctl(Of TextBox)(ne, "TextBox2").Text = "M1"
@@ -114,12 +124,126 @@ Public Class FormsTests
                   Assert.Equal("S-100", Ctl(Of TextBox)(ne, "TextBox1").Text)
                   Assert.Equal("RX", Ctl(Of TextBox)(ne, "TextBox4").Text)
                   Assert.Equal("ACME", Ctl(Of TextBox)(ne, "TextBox5").Text)
+                  Assert.Equal({"Clinica Sur", "Sede Playa"}, {Ctl(Of ComboBox)(ne, "ComboBox4").Text, Ctl(Of ComboBox)(ne, "ComboBox3").Text})
                   Ctl(Of TextBox)(ne, "TextBox2").Text = "M2"
                   Assert.Equal({"Equipo editado correctamente"}, CloseMessages(Sub() ClickItem(ne, "BarButtonItem2")))
                   Pump()
                   Assert.Contains("RX ACME M2 S-100", GridCells(grid))
                   Assert.DoesNotContain("M1", GridCells(grid))
               End Sub)
+        Dim t As New SOLDERIO.garrariaDataSet.equipoDataTable()
+        Call New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter().Fill(t)
+        Assert.Equal("Clinica Sur|Sede Playa", t.Rows.Cast(Of DataRow)().Select(Function(r) r("empresa") & "|" & r("sede")).Single())
+    End Sub
+
+    ' The same CUPS code added to two units keeps its description both times.
+    <Fact>
+    Public Sub NuevoEquipo_AgregarCups_TwiceKeepsDescription()
+        FreshDatabase()
+        DataLayerTests.Seed("INSERT INTO codigos_cups (codigo, descripcion) VALUES (?, ?)", "871121", "RADIOGRAFIA DE TORAX")
+        RunUi(Sub()
+                  Dim eq = SOLDERIO.Equipos.Instance()
+                  eq.Show()
+                  ClickItem(eq, "BarButtonItem2") ' Nuevo
+                  Dim ne = DefaultForm(Of SOLDERIO.NuevoEquipo)()
+                  Pump()
+                  For Each serial In {"S-1", "S-2"}
+                      Ctl(Of TextBox)(ne, "TextBox1").Text = serial
+                      Ctl(Of ComboBox)(ne, "ComboBox5").Text = "871121"
+                      Assert.Equal({"CUPS agregado correctamente al equipo actual"}, CloseMessages(AddressOf Ctl(Of Button)(ne, "SimpleButton1").PerformClick))
+                  Next
+              End Sub)
+        Dim t As New SOLDERIO.garrariaDataSet.cups_equiposDataTable()
+        Call New SOLDERIO.garrariaDataSetTableAdapters.cups_equiposTableAdapter().Fill(t)
+        Assert.Equal({"871121 RADIOGRAFIA DE TORAX", "871121 RADIOGRAFIA DE TORAX"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("cod_cup") & " " & r("desc_cup")))
+    End Sub
+
+    ' Editing a tube's model keeps its brand and unit, which are not the first in their lists.
+    <Fact>
+    Public Sub Tubos_Edit_KeepsBrandAndUnit()
+        FreshDatabase()
+        Dim marcas As New SOLDERIO.garrariaDataSetTableAdapters.marcaTableAdapter()
+        marcas.AgregarMarca("ACME") : marcas.AgregarMarca("BETA")
+        Dim equipos As New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter()
+        equipos.AgregarEquipo("RX ACME M1 S-1", "S-1", "Sala 1", "M1", "ACME", "RX", "Norte", "", "Clinica Sur")
+        equipos.AgregarEquipo("RX BETA M2 S-2", "S-2", "Sala 2", "M2", "BETA", "RX", "Norte", "", "Clinica Sur")
+        Dim tubos As New SOLDERIO.garrariaDataSetTableAdapters.tuboTableAdapter()
+        tubos.AgregarTubo("T-2", "MX1", 0.0001D, 0.001D, 0.01D, 0, 0, 0, 60D, 1.35D, 20D, "BETA", "RX BETA M2 S-2", 65D, "BETA MX1 T-2",
+            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+        RunUi(Sub()
+                  Dim tb = SOLDERIO.Tubos.Instance()
+                  tb.Show() : Pump()
+                  ClickItem(tb, "BarButtonItem3") ' Editar
+                  Dim nt = DefaultForm(Of SOLDERIO.NuevoTubo)()
+                  Pump()
+                  Assert.Equal({"BETA", "RX BETA M2 S-2"}, {Ctl(Of ComboBox)(nt, "ComboBox1").Text, Ctl(Of ComboBox)(nt, "ComboBox2").Text})
+                  Ctl(Of TextBox)(nt, "TextBox2").Text = "MX2"
+                  Assert.Equal({"Tubo agregado correctamente"}, CloseMessages(Sub() ClickItem(nt, "BarButtonItem1")))
+              End Sub)
+        Dim t As New SOLDERIO.garrariaDataSet.tuboDataTable()
+        tubos.Fill(t)
+        Assert.Equal("BETA MX2 T-2|BETA|RX BETA M2 S-2", t.Rows.Cast(Of DataRow)().Select(Function(r) r("nombre") & "|" & r("marca") & "|" & r("equipo")).Single())
+    End Sub
+
+    ' A COORDINADOR of the company's second site gets that site fixed, and the notification is saved with it.
+    <Fact>
+    Public Sub NuevaNoti_Coordinador_SavesOwnSite()
+        FreshDatabase()
+        DataLayerTests.Seed("INSERT INTO empresa (nombre, nit) VALUES (?, ?)", "Clinica Sur", "900")
+        DataLayerTests.Seed("INSERT INTO sede (nombre, nit) VALUES (?, ?)", "Sede Centro", "900")
+        DataLayerTests.Seed("INSERT INTO sede (nombre, nit) VALUES (?, ?)", "Sede Norte", "900")
+        RunUi(Sub()
+                  Dim p = DefaultForm(Of SOLDERIO.Principal)()
+                  For Each c In {"BarRol|COORDINADOR", "BarEmpresa|Clinica Sur", "BarSede|Sede Norte"}
+                      Ctl(Of DevExpress.XtraBars.BarItem)(p, c.Split("|"c)(0)).Caption = c.Split("|"c)(1)
+                  Next
+                  Dim notis = SOLDERIO.Notificaciones.Instance()
+                  notis.Show()
+                  ClickItem(notis, "BarButtonItem1") ' Nueva
+                  Dim nn = DefaultForm(Of SOLDERIO.NuevaNoti)()
+                  Pump()
+                  Assert.Equal({"Clinica Sur", "Sede Norte"}, {Ctl(Of ComboBox)(nn, "ComboBox5").Text, Ctl(Of ComboBox)(nn, "ComboBox4").Text})
+                  Ctl(Of TextBox)(nn, "TextBox1").Text = "Licencia de funcionamiento"
+                  CloseMessages(Sub() ClickItem(nn, "BarButtonItem5"), DialogResult.OK, New Date(2025, 2, 5).ToShortDateString())
+                  Assert.Empty(CloseMessages(Sub() ClickItem(nn, "BarButtonItem1")))
+              End Sub)
+        Dim t As New SOLDERIO.garrariaDataSet.notificacionDataTable()
+        Call New SOLDERIO.garrariaDataSetTableAdapters.notificacionTableAdapter().Fill(t)
+        Dim r = t.Rows.Cast(Of DataRow)().Single()
+        Assert.Equal({"Licencia de funcionamiento", "Clinica Sur", "Sede Norte"}, {r("nombre"), r("empresa"), r("sede")})
+        Assert.Equal(New Date(2025, 2, 5), CDate(r("fecha_alerta")))
+    End Sub
+
+    ' "Abrir Documento" hands the focused notification's path to the desktop's opener (xdg-open,
+    ' here a script on PATH that writes down what it is given).
+    <Fact>
+    Public Sub Notificaciones_AbrirDocumento_OpensFocusedPath()
+        FreshDatabase()
+        Dim dir = Path.Combine(Path.GetTempPath(), "solderio-open-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim opened = Path.Combine(dir, "opened.txt")
+        File.WriteAllText(Path.Combine(dir, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s' ""$1"" > '" & opened & "'" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(dir, "xdg-open")).WaitForExit()
+        Dim document = Path.Combine(dir, "licencia.pdf")
+        Call New SOLDERIO.garrariaDataSetTableAdapters.notificacionTableAdapter().AgregarNoti("LICENCIA", "Licencia", Date.Today, Date.Today, Date.Today, "Clinica Sur", "Sede Norte", "", document, "")
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & oldPath)
+        Try
+            RunUi(Sub()
+                      Dim notis = SOLDERIO.Notificaciones.Instance()
+                      notis.Show() : Pump()
+                      ClickItem(notis, "BarButtonItem4") ' Abrir Documento
+                  End Sub)
+            Dim until = Now.AddSeconds(10)
+            While Not File.Exists(opened) AndAlso Now < until
+                Threading.Thread.Sleep(50)
+            End While
+            Assert.Equal(document, File.ReadAllText(opened))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+            Directory.Delete(dir, True)
+        End Try
     End Sub
 
     <Fact>

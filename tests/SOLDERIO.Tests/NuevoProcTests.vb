@@ -5,14 +5,16 @@ Public Class NuevoProcTests
 
     ' Tube: A 0.0001, B 0.001, C 0.01 (RX and MO/RH), FDD 60, BSF 1.35, DPFC 20, SID 65; MO/RH: D 0.01, E 0.1.
     ' So at 70 kV rendimiento = 0.49 + 0.07 + 0.01 = 0.57 and at 30 kV = 0.13 with HVL = 0.3 + 0.1 = 0.40.
-    Private Shared Sub Preparar(tipo As String, nacimiento As Date)
+    ' Another unit of the site comes first in its list, so a shift's unit is not the first one.
+    Private Shared Sub Preparar(tipo As String, nacimiento As Date, Optional conTurno As Boolean = True)
         FreshDatabase()
+        Call New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter().AgregarEquipo("FLUOROSCOPIO ACME M0 S-1", "S-1", "SALA 2", "M0", "ACME", "FLUOROSCOPIO", "NORTE", "", "CLINICA")
         Dim equipo = tipo & " ACME M1 S-77"
         Call New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter().AgregarEquipo(equipo, "S-77", "SALA 1", "M1", "ACME", tipo, "NORTE", "", "CLINICA")
         Call New SOLDERIO.garrariaDataSetTableAdapters.tuboTableAdapter().AgregarTubo("T-9", "MX", 0.0001D, 0.001D, 0.01D, 0, 0, 0, 60D, 1.35D, 20D, "ACME", equipo, 65D, "ACME MX T-9",
             Nothing, Nothing, Nothing, 0.0001D, 0.001D, 0.01D, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
             Nothing, Nothing, 0.01D, 0.1D, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
-        Call New SOLDERIO.garrariaDataSetTableAdapters.turnoTableAdapter().AgregarTurno(Date.Today.ToShortDateString, "7:00", "13:00", "ANA PEREZ", equipo, "NORTE")
+        If conTurno Then Call New SOLDERIO.garrariaDataSetTableAdapters.turnoTableAdapter().AgregarTurno(Date.Today.ToShortDateString, "7:00", "13:00", "ANA PEREZ", equipo, "NORTE")
         Call New SOLDERIO.garrariaDataSetTableAdapters.pacienteTableAdapter().AgregarPaciente("CC", "123", "LUISA DIAZ", nacimiento, "F")
         Call New SOLDERIO.garrariaDataSetTableAdapters.tecnicaTableAdapter().AgregarTecnica("TORAX PA", equipo)
     End Sub
@@ -40,6 +42,12 @@ Public Class NuevoProcTests
         Next
         Return CloseMessages(Sub() Ctl(Of Button)(f, "SimpleButton1").PerformClick())
     End Function
+
+    ' Without a shift the unit is picked in its list, and leaving the list loads the unit's tube.
+    Private Shared Sub Elegir(f As Form, equipo As String)
+        Ctl(Of ComboBox)(f, "ComboBox3").SelectedValue = equipo
+        CallMember(f, "ComboBox3_Leave", f, EventArgs.Empty)
+    End Sub
 
     Private Shared Function Procedimientos() As SOLDERIO.garrariaDataSet.procedimientoDataTable
         Dim t As New SOLDERIO.garrariaDataSet.procedimientoDataTable()
@@ -151,6 +159,26 @@ Public Class NuevoProcTests
         Assert.Equal(450.0, CDbl(r("dosis")))
     End Sub
 
+    ' An X-ray row repeated with its reason, then a CT row saved on the other unit: the CT row
+    ' carries neither the X-ray tube's FDD and DPFC nor the repeat's reason.
+    <Fact>
+    Public Sub SinTurnoLaFilaSiguienteNoLlevaValoresDeLaAnterior()
+        Preparar("RAYOS X", Date.Today.AddYears(-30), conTurno:=False)
+        Call New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter().AgregarEquipo("TOMÓGRAFO ACME M2 S-78", "S-78", "SALA 3", "M2", "ACME", "TOMÓGRAFO", "NORTE", "", "CLINICA")
+        RunUi(Sub()
+                  Dim f = Abrir()
+                  Assert.True(Ctl(Of Control)(f, "ComboBox3").Visible)
+                  Elegir(f, "RAYOS X ACME M1 S-77")
+                  Assert.Empty(Calcular(f, "TextBox1", "70", "TextBox3", "200", "TextBox4", CStr(0.5), "TextBox2", "100"))
+                  CloseMessages(Sub() ClickItem(f, "BarButtonItem2"), DialogResult.OK, "Movimiento del paciente")
+                  Elegir(f, "TOMÓGRAFO ACME M2 S-78")
+                  Assert.Empty(Calcular(f, "TextBox6", CStr(12.5), "TextBox7", "450"))
+                  CloseMessages(Sub() ClickItem(f, "BarButtonItem1"))
+              End Sub)
+        Assert.Equal({"REPETIDO|Movimiento del paciente|60|20|ANA PEREZ", "REALIZADO||0|0|ANA PEREZ"},
+                     Procedimientos().Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", {"estado", "motivo", "fdd", "dpfc", "tecnologo"}.Select(Function(c) Convert.ToString(r(c))))))
+    End Sub
+
     <Fact>
     Public Sub NuevoPacCopiaElPacienteANuevoProc()
         Dim nacimiento = New Date(1980, 3, 15)
@@ -165,6 +193,23 @@ Public Class NuevoProcTests
                   CloseMessages(Sub() ClickItem(pac, "BarButtonItem4"), inputText:="123")
                   Assert.Equal({"123", "LUISA DIAZ"}, {Ctl(Of Control)(proc, "Label75").Text, Ctl(Of Control)(proc, "Label76").Text})
                   Assert.Equal(nacimiento, CDate(Ctl(Of Control)(proc, "Label77").Text).Date)
+                  Assert.Equal("F", Ctl(Of Control)(proc, "Label146").Text)
+                  Assert.True(Ctl(Of Control)(proc, "Label146").Visible)
+              End Sub)
+    End Sub
+
+    ' A technologist sees only NuevoProc; its "Nuevo Turno" opens NewTurno inside the main window.
+    <Fact>
+    Public Sub NuevoTurnoAbreNewTurnoEnLaVentanaPrincipal()
+        Preparar("RAYOS X", Date.Today.AddYears(-30))
+        RunUi(Sub()
+                  Dim p = DefaultForm(Of SOLDERIO.Principal)()
+                  p.Show() : Pump()
+                  CallMember(p, "NavBarItem6_LinkClicked", p, Nothing) : Pump()
+                  ClickItem(p.MdiChildren.OfType(Of SOLDERIO.NuevoProc)().Single(), "BarButtonItem7") : Pump()
+                  Dim nt = DefaultForm(Of SOLDERIO.NewTurno)()
+                  Assert.Same(p, nt.MdiParent)
+                  Assert.True(nt.Visible)
               End Sub)
     End Sub
 
