@@ -4,6 +4,9 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 source ./deps.sh
+# The users' culture, Spanish (Colombia): dates day/month/year, decimal comma (Mono carries its data).
+unset LC_ALL
+export LANG=es_CO.UTF-8
 dotnet build tests/SOLDERIO.Tests/SOLDERIO.Tests.vbproj -c Release -nologo -v q
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 rm -f test-results.xml

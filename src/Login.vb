@@ -339,6 +339,7 @@ Public Class Login
         Label10.Text = DateTime.Now.ToShortDateString
         LicenciaTableAdapter.Fill(GarrariaDataSet1.licencia)
         UsuarioTableAdapter.Fill(GarrariaDataSet.usuario)
+        DevExpress.XtraBars.Ribbon.RibbonForm.BlankWhenEmpty(Me)
 
     End Sub
 

@@ -5,9 +5,14 @@ Public Class FormsTests
     Private Shared ReadOnly LicenseFiles As String() = {
         Path.Combine(Application.StartupPath, "licencia.lic"), Application.StartupPath & "\licencia.lic"}
 
+    ' Texts bound to lists with no rows show empty (as on .NET): the unknown company's name, its
+    ' nit and the versions. Every step still refuses.
     <Fact>
     Public Sub Login_WithoutLicenceFile_AsksForActivationAndRefuses()
         FreshDatabase()
+        DataLayerTests.Seed("INSERT INTO empresa (nombre, nit) VALUES (?, ?)", "Clinica Sur", "900")
+        DataLayerTests.Seed("INSERT INTO usuario (usuario, [password], rol, empresa, sede, nombre, apellido) VALUES (?, ?, ?, ?, ?, ?, ?)",
+                            "ana", "1", "TECNOLOGO", "Clinica Sur", "Norte", "Ana", "Ruiz")
         Assert.DoesNotContain(LicenseFiles, AddressOf File.Exists)
         RunUi(Sub()
                   Dim l As New SOLDERIO.Login()
@@ -20,8 +25,10 @@ Public Class FormsTests
 
                   Assert.Equal({"Debe diligenciar los datos de la empresa para realizar la activación"}, CloseMessages(AddressOf button1.PerformClick))
 
-                  ' A NIT with no licencia row has no licences available.
+                  ' A NIT with no licencia row has no company name and no licences available.
                   Ctl(Of TextBox)(l, "TextBox4").Text = "900123456"
+                  CallMember(l, "TextBox4_Leave", l, EventArgs.Empty)
+                  Assert.Equal("", Ctl(Of TextBox)(l, "TextBox5").Text)
                   Ctl(Of TextBox)(l, "TextBox5").Text = "Clínica Prueba"
                   Assert.StartsWith("No posee licencias disponibles", CloseMessages(AddressOf button1.PerformClick).Single())
                   Assert.Equal("ACTIVAR", button1.Text)
@@ -29,12 +36,17 @@ Public Class FormsTests
                   Call New SOLDERIO.garrariaDataSetTableAdapters.activacionesTableAdapter().Fill(act)
                   Assert.Equal(0, act.Rows.Count)
 
-                  ' Sign-in mode (as after an activation) with no update pending: empty fields get their messages.
+                  ' Sign-in mode (as after an activation), no versions listed so no update prompt: empty
+                  ' fields get their messages, and a known user of an unknown company is refused.
                   button1.Text = "INGRESAR"
-                  Ctl(Of Label)(l, "Label22").Text = Ctl(Of Label)(l, "Label24").Text
                   Assert.Equal({"Debe digitar la identificación de la empresa"}, CloseMessages(AddressOf button1.PerformClick))
                   Ctl(Of TextBox)(l, "TextBox3").Text = "900123456"
+                  CallMember(l, "TextBox3_Leave", l, EventArgs.Empty)
                   Assert.Equal({"Nombre de usuario o contraseña incorrecto"}, CloseMessages(AddressOf button1.PerformClick))
+                  Ctl(Of TextBox)(l, "TextBox1").Text = "ana"
+                  CallMember(l, "TextBox1_Leave", l, EventArgs.Empty)
+                  Ctl(Of TextBox)(l, "TextBox2").Text = "1"
+                  Assert.Equal({"ID de la empresa incorrecto"}, CloseMessages(AddressOf button1.PerformClick))
                   Assert.False(DefaultForm(Of SOLDERIO.Principal)().Visible)
               End Sub)
         Assert.DoesNotContain(LicenseFiles, AddressOf File.Exists)
@@ -205,7 +217,7 @@ Public Class FormsTests
                   Pump()
                   Assert.Equal({"Clinica Sur", "Sede Norte"}, {Ctl(Of ComboBox)(nn, "ComboBox5").Text, Ctl(Of ComboBox)(nn, "ComboBox4").Text})
                   Ctl(Of TextBox)(nn, "TextBox1").Text = "Licencia de funcionamiento"
-                  CloseMessages(Sub() ClickItem(nn, "BarButtonItem5"), DialogResult.OK, New Date(2025, 2, 5).ToShortDateString())
+                  CloseMessages(Sub() ClickItem(nn, "BarButtonItem5"), DialogResult.OK, "05/02/2025") ' dd/mm/yyyy, as the prompt asks
                   Assert.Empty(CloseMessages(Sub() ClickItem(nn, "BarButtonItem1")))
               End Sub)
         Dim t As New SOLDERIO.garrariaDataSet.notificacionDataTable()

@@ -64,7 +64,7 @@ Public Class NuevoProcTests
                   Assert.True(Ctl(Of Control)(f, "TextBox2").Visible)
                   Assert.False(Ctl(Of Control)(f, "GroupBox2").Visible)
                   ' FSD 100 + DPFC 20 = 120; mAs = 200 × 0.5 = 100; 0.57 × 100 = 57; 57 × (60/120)² = 14.25; × 1.35 = 19.2375.
-                  Assert.Empty(Calcular(f, "TextBox1", "70", "TextBox3", "200", "TextBox4", CStr(0.5), "TextBox2", "100"))
+                  Assert.Empty(Calcular(f, "TextBox1", "70", "TextBox3", "200", "TextBox4", "0,5", "TextBox2", "100"))
                   Assert.Equal({120, 0.57, 57, 14.25, 19.2375}, {"Label26", "Label27", "Label28", "Label29", "Label30"}.Select(Function(l) Math.Round(Num(f, l), 6)))
                   Assert.False(Ctl(Of Control)(f, "SimpleButton1").Enabled)
                   Dim msgs = CloseMessages(Sub() ClickItem(f, "BarButtonItem1"))
@@ -150,12 +150,12 @@ Public Class NuevoProcTests
                   Dim f = Abrir()
                   Assert.True(Ctl(Of Control)(f, "TextBox6").Visible And Ctl(Of Control)(f, "TextBox7").Visible)
                   Assert.False(Ctl(Of Control)(f, "TextBox2").Visible Or Ctl(Of Control)(f, "GroupBox2").Visible)
-                  Assert.Empty(Calcular(f, "TextBox1", "120", "TextBox3", "200", "TextBox4", "2", "TextBox6", CStr(12.5), "TextBox7", "450"))
+                  Assert.Empty(Calcular(f, "TextBox1", "120", "TextBox3", "200", "TextBox4", "2", "TextBox6", "12,5", "TextBox7", "450"))
                   Dim msgs = CloseMessages(Sub() ClickItem(f, "BarButtonItem2"), DialogResult.OK, "Movimiento del paciente")
                   Assert.Equal("Repetición de procedimiento guardada correctamente", msgs.Last())
               End Sub)
         Dim r = Procedimientos().Single()
-        Assert.Equal({"REPETIDO", "Movimiento del paciente", "DLP", "mGy·cm", CStr(12.5), "400"}, {r("estado"), r("motivo"), r("magnitud"), r("unidades"), r("ctdivol"), r("mas")})
+        Assert.Equal({"REPETIDO", "Movimiento del paciente", "DLP", "mGy·cm", "12,5", "400"}, {r("estado"), r("motivo"), r("magnitud"), r("unidades"), r("ctdivol"), r("mas")})
         Assert.Equal(450.0, CDbl(r("dosis")))
     End Sub
 
@@ -169,10 +169,10 @@ Public Class NuevoProcTests
                   Dim f = Abrir()
                   Assert.True(Ctl(Of Control)(f, "ComboBox3").Visible)
                   Elegir(f, "RAYOS X ACME M1 S-77")
-                  Assert.Empty(Calcular(f, "TextBox1", "70", "TextBox3", "200", "TextBox4", CStr(0.5), "TextBox2", "100"))
+                  Assert.Empty(Calcular(f, "TextBox1", "70", "TextBox3", "200", "TextBox4", "0,5", "TextBox2", "100"))
                   CloseMessages(Sub() ClickItem(f, "BarButtonItem2"), DialogResult.OK, "Movimiento del paciente")
                   Elegir(f, "TOMÓGRAFO ACME M2 S-78")
-                  Assert.Empty(Calcular(f, "TextBox6", CStr(12.5), "TextBox7", "450"))
+                  Assert.Empty(Calcular(f, "TextBox6", "12,5", "TextBox7", "450"))
                   CloseMessages(Sub() ClickItem(f, "BarButtonItem1"))
               End Sub)
         Assert.Equal({"REPETIDO|Movimiento del paciente|60|20|ANA PEREZ", "REALIZADO||0|0|ANA PEREZ"},

@@ -14,9 +14,17 @@ Namespace Global.DevExpress.XtraBars.Ribbon
 
         ' On .NET a text bound to a list with no rows shows empty; Mono's Binding keeps the last
         ' value (or the designer text), and the forms test those labels for "" (no shift, no tube,
-        ' no code). This gives the bound text properties of the form the .NET behaviour.
-        Private Shared Sub BlankWhenEmpty(parent As Control)
+        ' no code). This gives the bound text properties of the form, and the text of its combo
+        ' boxes bound through DataSource, the .NET behaviour. Login (a plain Form) calls it itself.
+        Friend Shared Sub BlankWhenEmpty(parent As Control)
             For Each c As Control In parent.Controls
+                Dim cb = TryCast(c, ComboBox)
+                If cb IsNot Nothing AndAlso cb.DataSource IsNot Nothing Then
+                    Dim cm = TryCast(cb.BindingContext(cb.DataSource), CurrencyManager)
+                    Dim blankList As EventHandler = Sub(s, ev) If cm.Count = 0 AndAlso cb.Text <> "" Then cb.Text = ""
+                    AddHandler cm.ListChanged, Sub(s, ev) blankList(s, ev)
+                    blankList(Nothing, EventArgs.Empty)
+                End If
                 For Each b As Binding In c.DataBindings
                     Dim bm = TryCast(b.BindingManagerBase, CurrencyManager)
                     Dim p = System.ComponentModel.TypeDescriptor.GetProperties(c)(b.PropertyName)
