@@ -34,7 +34,8 @@ Namespace Global.DevExpress.XtraBars.Ribbon
                     AddHandler bm.ItemChanged, Sub(s, ev) blank(s, ev)
                     AddHandler bm.CurrentChanged, blank
                     AddHandler bm.ListChanged, Sub(s, ev) blank(s, ev)
-                    blank(Nothing, EventArgs.Empty)
+                    ' Once the form is up: blanking a label during Load lets Mono draw hidden siblings over its group boxes.
+                    c.FindForm().BeginInvoke(blank, Nothing, EventArgs.Empty)
                 Next
                 BlankWhenEmpty(c)
             Next
