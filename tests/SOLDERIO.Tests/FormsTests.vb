@@ -105,16 +105,22 @@ Public Class FormsTests
         Next
     End Sub
 
+    ' Equipos → Nuevo, as the user opens NuevoEquipo.
+    Private Shared Function OpenNuevoEquipo() As SOLDERIO.NuevoEquipo
+        Dim eq = SOLDERIO.Equipos.Instance()
+        eq.Show()
+        ClickItem(eq, "BarButtonItem2") ' Nuevo
+        Pump()
+        Return DefaultForm(Of SOLDERIO.NuevoEquipo)()
+    End Function
+
     <Fact>
     Public Sub Equipos_AddAndEditThroughNuevoEquipo_ShowInGrid()
         FreshDatabase()
         SeedCompanies()
         RunUi(Sub()
+                  Dim ne = OpenNuevoEquipo()
                   Dim eq = SOLDERIO.Equipos.Instance()
-                  eq.Show()
-                  ClickItem(eq, "BarButtonItem2") ' Nuevo
-                  Dim ne = DefaultForm(Of SOLDERIO.NuevoEquipo)()
-                  Pump()
                   Assert.Equal("Nuevo Equipo", ne.Text)
                   Ctl(Of ComboBox)(ne, "ComboBox4").Text = "Clinica Sur"
                   Ctl(Of ComboBox)(ne, "ComboBox3").Text = "Sede Playa"
@@ -154,11 +160,7 @@ Public Class FormsTests
         FreshDatabase()
         DataLayerTests.Seed("INSERT INTO codigos_cups (codigo, descripcion) VALUES (?, ?)", "871121", "RADIOGRAFIA DE TORAX")
         RunUi(Sub()
-                  Dim eq = SOLDERIO.Equipos.Instance()
-                  eq.Show()
-                  ClickItem(eq, "BarButtonItem2") ' Nuevo
-                  Dim ne = DefaultForm(Of SOLDERIO.NuevoEquipo)()
-                  Pump()
+                  Dim ne = OpenNuevoEquipo()
                   For Each serial In {"S-1", "S-2"}
                       Ctl(Of TextBox)(ne, "TextBox1").Text = serial
                       Ctl(Of ComboBox)(ne, "ComboBox5").Text = "871121"
