@@ -208,10 +208,7 @@ Public Class FormsTests
         DataLayerTests.Seed("INSERT INTO sede (nombre, nit) VALUES (?, ?)", "Sede Centro", "900")
         DataLayerTests.Seed("INSERT INTO sede (nombre, nit) VALUES (?, ?)", "Sede Norte", "900")
         RunUi(Sub()
-                  Dim p = DefaultForm(Of SOLDERIO.Principal)()
-                  For Each c In {"BarRol|COORDINADOR", "BarEmpresa|Clinica Sur", "BarSede|Sede Norte"}
-                      Ctl(Of DevExpress.XtraBars.BarItem)(p, c.Split("|"c)(0)).Caption = c.Split("|"c)(1)
-                  Next
+                  SetCaption("BarRol", "COORDINADOR") : SetCaption("BarEmpresa", "Clinica Sur") : SetCaption("BarSede", "Sede Norte")
                   Dim notis = SOLDERIO.Notificaciones.Instance()
                   notis.Show()
                   ClickItem(notis, "BarButtonItem1") ' Nueva
@@ -265,7 +262,7 @@ Public Class FormsTests
         FreshDatabase()
         Call New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter().AgregarEquipo("RX ACME M1 S-100", "S-100", "Sala 1", "M1", "ACME", "RX", "Norte", "", "Clínica Prueba")
         RunUi(Sub()
-                  Ctl(Of DevExpress.XtraBars.BarItem)(DefaultForm(Of SOLDERIO.Principal)(), "BarSede").Caption = "Norte"
+                  SetCaption("BarSede", "Norte")
                   Dim nt = DefaultForm(Of SOLDERIO.NewTurno)()
                   nt.Show()
                   Pump()

@@ -77,11 +77,6 @@ Public Class GridTests
               End Sub)
     End Sub
 
-    ' Sets a caption of Principal's status items on the default instance Reportes reads.
-    Private Shared Sub SetCaption(item As String, caption As String)
-        Ctl(Of DevExpress.XtraBars.BarItem)(DefaultForm(Of SOLDERIO.Principal)(), item).Caption = caption
-    End Sub
-
     Private Shared Sub AddRow(t As DataTable, values As Dictionary(Of String, Object))
         Dim r = t.NewRow()
         For Each c As DataColumn In t.Columns

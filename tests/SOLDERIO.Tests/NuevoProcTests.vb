@@ -25,9 +25,7 @@ Public Class NuevoProcTests
 
     ' Signs in as Login would, opens NuevoProc with today's shift and looks up patient 123.
     Private Shared Function Abrir() As Form
-        For Each p In {"BarUsuario|ana", "BarRol|TECNOLOGO", "BarEmpresa|CLINICA", "BarSede|NORTE"}
-            Ctl(Of DevExpress.XtraBars.BarItem)(DefaultForm(Of SOLDERIO.Principal)(), p.Split("|"c)(0)).Caption = p.Split("|"c)(1)
-        Next
+        SetCaption("BarUsuario", "ana") : SetCaption("BarRol", "TECNOLOGO") : SetCaption("BarEmpresa", "CLINICA") : SetCaption("BarSede", "NORTE")
         Ctl(Of Label)(DefaultForm(Of SOLDERIO.Login)(), "Label8").Text = "ANA"
         Ctl(Of Label)(DefaultForm(Of SOLDERIO.Login)(), "Label9").Text = "PEREZ"
         Dim f As New SOLDERIO.NuevoProc()
@@ -184,7 +182,7 @@ Public Class NuevoProcTests
         Dim nacimiento = New Date(1980, 3, 15)
         Preparar("RAYOS X", nacimiento)
         RunUi(Sub()
-                  Ctl(Of DevExpress.XtraBars.BarItem)(DefaultForm(Of SOLDERIO.Principal)(), "BarSede").Caption = "NORTE"
+                  SetCaption("BarSede", "NORTE")
                   Dim proc = DefaultForm(Of SOLDERIO.NuevoProc)()
                   proc.Show() : Pump()
                   ClickItem(proc, "BarButtonItem4") : Pump()

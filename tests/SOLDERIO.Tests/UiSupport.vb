@@ -164,6 +164,12 @@ Public Module UiSupport
         Return myProject.GetProperty("Forms", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(Nothing)
     End Function
 
+    ''' <summary>Sets a caption of Principal's status items (BarUsuario, BarRol, BarEmpresa, BarSede) on the
+    ''' default instance the forms read, as the sign-in does.</summary>
+    Public Sub SetCaption(item As String, caption As String)
+        Ctl(Of DevExpress.XtraBars.BarItem)(DefaultForm(Of SOLDERIO.Principal)(), item).Caption = caption
+    End Sub
+
     ''' <summary>Clicks a ribbon item (BarButtonItem) of a form, by name.</summary>
     Public Sub ClickItem(owner As Object, name As String)
         Ctl(Of DevExpress.XtraBars.BarItem)(owner, name).PerformClick()
