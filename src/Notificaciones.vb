@@ -21,7 +21,7 @@ Public Class Notificaciones
         If Principal.BarRol.Caption = "SUPER COORDINADOR" Or Principal.BarRol.Caption = "COORDINADOR" Then
             ' Only these two roles are filtered; every other role sees all rows. The filter sits
             ' on the grid view, so refilling the table keeps it.
-            GridView1.ActiveFilterString = "[EMPRESA] = '" & Principal.BarEmpresa.Caption & "'"
+            GridView1.ActiveFilterString = "[EMPRESA] = '" & Principal.BarEmpresa.Caption.Replace("'", "''") & "'"
 
         End If
 
