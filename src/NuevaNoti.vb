@@ -1,14 +1,18 @@
 Imports System.Data.SqlClient
 Public Class NuevaNoti
 
+    Private guardado As Boolean
+
 #Region "Procedimientos"
 
     Private Sub Agregar()
+        guardado = False
         Try
             ' The alert date is read back from Label11's text, so CDate must be able to parse it
             ' under the current culture. The ToShortDateString and CDate round trip drops the time
             ' part of both calendar dates.
             NotificacionTableAdapter.AgregarNoti(ComboBox1.Text, TextBox1.Text, CDate(CalendarControl1.DateTime.ToShortDateString), CDate(CalendarControl2.DateTime.ToShortDateString), CDate(Label11.Text), ComboBox5.Text, ComboBox4.Text, ComboBox2.Text, TextEdit1.Text, "")
+            guardado = True
 
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "Error")
@@ -35,15 +39,15 @@ Public Class NuevaNoti
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
-        ' Agregar shows its errors in a message box and does not rethrow, so the next step always
-        ' runs.
+        ' Agregar shows its errors in a message box and does not rethrow, so the next step only
+        ' runs when the insert succeeded.
         Agregar()
-        Me.Close()
+        If guardado Then Me.Close()
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
         Agregar()
-        Limpiar()
+        If guardado Then Limpiar()
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
