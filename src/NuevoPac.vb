@@ -67,7 +67,9 @@ Public Class NuevoPac
 
     Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
         Try
-            Me.PacienteTableAdapter.ActualizarPaciente(ComboBox1.Text, TextBox1.Text, TextBox2.Text, DateEdit1.DateTime, ComboBox2.Text, TextBox1.Text)
+            ' After a lookup (the add buttons are then disabled) the row is found by the document
+            ' it was loaded with, so the document itself can be changed.
+            Me.PacienteTableAdapter.ActualizarPaciente(ComboBox1.Text, TextBox1.Text, TextBox2.Text, DateEdit1.DateTime, ComboBox2.Text, If(BarButtonItem1.Enabled, TextBox1.Text, Label6.Text))
         Catch ex As Exception
             MsgBox(ex.ToString(), MsgBoxStyle.Critical, "Error")
         End Try
