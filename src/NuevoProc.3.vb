@@ -16,8 +16,9 @@ Partial Public Class NuevoProc
 
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         Me.estado = "REPETIDO"
-        ' A cancelled InputBox returns an empty string, and the save still runs.
+        ' A cancelled InputBox returns an empty string, and then nothing is saved.
         Me.motivo = InputBox("Ingrese el motivo por el cual se repetirá el procedimiento", "Repetir Procedimiento")
+        If String.IsNullOrEmpty(Me.motivo) Then Exit Sub
         If Not GuardarProcedimiento() Then Exit Sub
         MsgBox("Repetición de procedimiento guardada correctamente", vbInformation, "Repetir Procedimiento")
         SimpleButton1.Enabled = True
