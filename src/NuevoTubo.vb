@@ -16,6 +16,7 @@ Public Class NuevoTubo
     Dim vard1 As Decimal, vare1 As Decimal, vard2 As Decimal, vare2 As Decimal, vard3 As Decimal, vare3 As Decimal, vard4 As Decimal, vare4 As Decimal
     Dim vard5 As Decimal, vare5 As Decimal, vard6 As Decimal, vare6 As Decimal
     Dim nombre As String
+    Dim guardado As Boolean
 
     ''' <summary>
     ''' Sede and empresa fill GarrariaDataSet1, while tubo, marca and equipo fill GarrariaDataSet, so the
@@ -79,8 +80,10 @@ Public Class NuevoTubo
             ' per-anode values are grouped by letter (all A, then all B, ...). Label17 must hold
             ' an integer id or CInt throws outside this Try.
             TuboTableAdapter.ActualizarTubo(TextBox1.Text, TextBox2.Text, vara, varb, varc, vacio, vacio, vacio, bsf, dpfc, ComboBox1.Text, ComboBox2.Text, fdd, sid, nombre, vara1, vara2, vara3, vara4, vara5, vara6, varb1, varb2, varb3, varb4, varb5, varb6, varc1, varc2, varc3, varc4, varc5, varc6, vard1, vard2, vard3, vard4, vard5, vard6, vare1, vare2, vare3, vare4, vare5, vare6, CInt(Label17.Text))
+            guardado = True
             MsgBox("Tubo agregado correctamente", MsgBoxStyle.Information, "Nuevo Tubo")
         Catch ex As Exception
+            guardado = False
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
@@ -126,7 +129,7 @@ Public Class NuevoTubo
             Me.Close()
         Else
             Editar()
-            Me.Close()
+            If guardado Then Me.Close()
         End If
     End Sub
 
@@ -196,58 +199,64 @@ Public Class NuevoTubo
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Cancelling an InputBox returns an empty string, which throws FormatException. Values
+        ' Cancelling or clearing an InputBox keeps the variable's previous value. Values
         ' already entered earlier in the same click are kept.
-        vara1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro MO/MO", "Variable A MO/MO", "0"))
-        varb1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro MO/MO", "Variable B MO/MO", "0"))
-        varc1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro MO/MO", "Variable C MO/MO", "0"))
-        vard1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL MO/MO", "Variable D MO/MO", "0"))
-        vare1 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL MO/MO", "Variable E MO/MO", "0"))
+        vara1 = PedirValor("Introduzca el valor de la variable A para el Anodo Filtro MO/MO", "Variable A MO/MO", vara1)
+        varb1 = PedirValor("Introduzca el valor de la variable B para el Anodo Filtro MO/MO", "Variable B MO/MO", varb1)
+        varc1 = PedirValor("Introduzca el valor de la variable C para el Anodo Filtro MO/MO", "Variable C MO/MO", varc1)
+        vard1 = PedirValor("Introduzca el valor de la variable D para el cálculo HVL MO/MO", "Variable D MO/MO", vard1)
+        vare1 = PedirValor("Introduzca el valor de la variable E para el cálculo HVL MO/MO", "Variable E MO/MO", vare1)
 
     End Sub
 
+    Private Function PedirValor(ByVal mensaje As String, ByVal titulo As String, ByVal actual As Decimal) As Decimal
+        Dim valor As Decimal
+        If Decimal.TryParse(InputBox(mensaje, titulo, "0"), valor) Then Return valor
+        Return actual
+    End Function
+
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        vara2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro MO/RH", "Variable A MO/RH", "0"))
-        varb2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro MO/RH", "Variable B MO/RH", "0"))
-        varc2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro MO/RH", "Variable C MO/RH", "0"))
-        vard2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL MO/RH", "Variable D MO/RH", "0"))
-        vare2 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL MO/RH", "Variable E MO/RH", "0"))
+        vara2 = PedirValor("Introduzca el valor de la variable A para el Anodo Filtro MO/RH", "Variable A MO/RH", vara2)
+        varb2 = PedirValor("Introduzca el valor de la variable B para el Anodo Filtro MO/RH", "Variable B MO/RH", varb2)
+        varc2 = PedirValor("Introduzca el valor de la variable C para el Anodo Filtro MO/RH", "Variable C MO/RH", varc2)
+        vard2 = PedirValor("Introduzca el valor de la variable D para el cálculo HVL MO/RH", "Variable D MO/RH", vard2)
+        vare2 = PedirValor("Introduzca el valor de la variable E para el cálculo HVL MO/RH", "Variable E MO/RH", vare2)
 
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        vara3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro RH/RH", "Variable A RH/RH", "0"))
-        varb3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro RH/RH", "Variable B RH/RH", "0"))
-        varc3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro RH/RH", "Variable C RH/RH", "0"))
-        vard3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL RH/RH", "Variable D RH/RH", "0"))
-        vare3 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL RH/RH", "Variable E RH/RH", "0"))
+        vara3 = PedirValor("Introduzca el valor de la variable A para el Anodo Filtro RH/RH", "Variable A RH/RH", vara3)
+        varb3 = PedirValor("Introduzca el valor de la variable B para el Anodo Filtro RH/RH", "Variable B RH/RH", varb3)
+        varc3 = PedirValor("Introduzca el valor de la variable C para el Anodo Filtro RH/RH", "Variable C RH/RH", varc3)
+        vard3 = PedirValor("Introduzca el valor de la variable D para el cálculo HVL RH/RH", "Variable D RH/RH", vard3)
+        vare3 = PedirValor("Introduzca el valor de la variable E para el cálculo HVL RH/RH", "Variable E RH/RH", vare3)
 
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        vara4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro RH/AL", "Variable A RH/AL", "0"))
-        varb4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro RH/AL", "Variable B RH/AL", "0"))
-        varc4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro RH/AL", "Variable C RH/AL", "0"))
-        vard4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL RH/AL", "Variable D RH/AL", "0"))
-        vare4 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL RH/AL", "Variable E RH/AL", "0"))
+        vara4 = PedirValor("Introduzca el valor de la variable A para el Anodo Filtro RH/AL", "Variable A RH/AL", vara4)
+        varb4 = PedirValor("Introduzca el valor de la variable B para el Anodo Filtro RH/AL", "Variable B RH/AL", varb4)
+        varc4 = PedirValor("Introduzca el valor de la variable C para el Anodo Filtro RH/AL", "Variable C RH/AL", varc4)
+        vard4 = PedirValor("Introduzca el valor de la variable D para el cálculo HVL RH/AL", "Variable D RH/AL", vard4)
+        vare4 = PedirValor("Introduzca el valor de la variable E para el cálculo HVL RH/AL", "Variable E RH/AL", vare4)
 
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
-        vara5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro W/RH", "Variable A W/RH", "0"))
-        varb5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro W/RH", "Variable B W/RH", "0"))
-        varc5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro W/RH", "Variable C W/RH", "0"))
-        vard5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL W/RH", "Variable D W/RH", "0"))
-        vare5 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL W/RH", "Variable E W/RH", "0"))
+        vara5 = PedirValor("Introduzca el valor de la variable A para el Anodo Filtro W/RH", "Variable A W/RH", vara5)
+        varb5 = PedirValor("Introduzca el valor de la variable B para el Anodo Filtro W/RH", "Variable B W/RH", varb5)
+        varc5 = PedirValor("Introduzca el valor de la variable C para el Anodo Filtro W/RH", "Variable C W/RH", varc5)
+        vard5 = PedirValor("Introduzca el valor de la variable D para el cálculo HVL W/RH", "Variable D W/RH", vard5)
+        vare5 = PedirValor("Introduzca el valor de la variable E para el cálculo HVL W/RH", "Variable E W/RH", vare5)
 
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        vara6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable A para el Anodo Filtro W/AG", "Variable A W/AG", "0"))
-        varb6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable B para el Anodo Filtro W/AG", "Variable B W/AG", "0"))
-        varc6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable C para el Anodo Filtro W/AG", "Variable C W/AG", "0"))
-        vard6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable D para el cálculo HVL W/AG", "Variable D W/AG", "0"))
-        vare6 = Convert.ToDecimal(InputBox("Introduzca el valor de la variable E para el cálculo HVL W/AG", "Variable E W/AG", "0"))
+        vara6 = PedirValor("Introduzca el valor de la variable A para el Anodo Filtro W/AG", "Variable A W/AG", vara6)
+        varb6 = PedirValor("Introduzca el valor de la variable B para el Anodo Filtro W/AG", "Variable B W/AG", varb6)
+        varc6 = PedirValor("Introduzca el valor de la variable C para el Anodo Filtro W/AG", "Variable C W/AG", varc6)
+        vard6 = PedirValor("Introduzca el valor de la variable D para el cálculo HVL W/AG", "Variable D W/AG", vard6)
+        vare6 = PedirValor("Introduzca el valor de la variable E para el cálculo HVL W/AG", "Variable E W/AG", vare6)
 
     End Sub
 
