@@ -33,9 +33,6 @@ Public Class NuevoTur
     ''' Does the same work as GridView1_RowClick, so both handlers need to be changed together.
     ''' </summary>
     Private Sub GridView1_Click(sender As Object, e As EventArgs) Handles GridView1.Click
-        ' These are read before the labels are overwritten below, so the shift lookup uses the
-        ' name that was shown before this click.
-        Dim tecno As String = Label4.Text + " " + Label7.Text
         Dim Fecha As String = DateTimePicker1.Value.ToShortDateString
         Try
             Label4.Text = GridView1.Columns.View.GetFocusedRowCellValue("nombre").ToString
@@ -49,7 +46,7 @@ Public Class NuevoTur
         ' Label12 is bound to the current usuario row's empresa. Label13 is bound to empresa.nit
         ' and feeds LlenarSede, so ConsultarNIT must run before it.
         EmpresaTableAdapter.ConsultarNIT(Me.GarrariaDataSet2.empresa, Label12.Text)
-        Me.TurnoTableAdapter.ConsultarTurno(Me.GarrariaDataSet.turno, Fecha, tecno)
+        Me.TurnoTableAdapter.ConsultarTurno(Me.GarrariaDataSet.turno, Fecha, Label4.Text + " " + Label7.Text)
         SedeTableAdapter.LlenarSede(GarrariaDataSet1.sede, Label13.Text)
     End Sub
 
@@ -90,7 +87,6 @@ Public Class NuevoTur
     End Sub
 
     Private Sub GridView1_RowClick(sender As Object, e As RowClickEventArgs) Handles GridView1.RowClick
-        Dim tecno As String = Label4.Text + " " + Label7.Text
         Dim Fecha As String = DateTimePicker1.Value.ToShortDateString
         Try
             Label4.Text = GridView1.Columns.View.GetFocusedRowCellValue("nombre").ToString
@@ -100,7 +96,7 @@ Public Class NuevoTur
 
         End Try
         EmpresaTableAdapter.ConsultarNIT(Me.GarrariaDataSet2.empresa, Label12.Text)
-        Me.TurnoTableAdapter.ConsultarTurno(Me.GarrariaDataSet.turno, Fecha, tecno)
+        Me.TurnoTableAdapter.ConsultarTurno(Me.GarrariaDataSet.turno, Fecha, Label4.Text + " " + Label7.Text)
         SedeTableAdapter.LlenarSede(GarrariaDataSet1.sede, Label13.Text)
     End Sub
 
