@@ -412,6 +412,9 @@ Public Class Parametros
       Select Case Label3.Text
         Case "marca"
           Dim mar As String = InputBox("Digite el nuevo valor", "Editar Marca", "", -1, -1)
+          If mar = "" Then
+            mar = TextBox1.Text
+          End If
           Try
             MarcaTableAdapter.ActualizarMarca(mar, TextBox1.Text)
             MarcaTableAdapter.Fill(GarrariaDataSet.marca)
@@ -421,6 +424,9 @@ Public Class Parametros
           End Try
         Case "tipo equipo"
           Dim equi As String = InputBox("Digite el nuevo valor", "Editar Tipo de Equipo", "", -1, -1)
+          If equi = "" Then
+            equi = TextBox1.Text
+          End If
           Try
             Tipo_equipoTableAdapter.ActualizarTipoEquipo(equi, TextBox1.Text)
             Tipo_equipoTableAdapter.Fill(GarrariaDataSet.tipo_equipo)
@@ -430,6 +436,9 @@ Public Class Parametros
           End Try
         Case "tipo documento"
           Dim doc As String = InputBox("Digite el nuevo valor", "Editar Tipo de Documento", "", -1, -1)
+          If doc = "" Then
+            doc = TextBox1.Text
+          End If
           Try
             Tipo_docTableAdapter.ActualizarTipoDoc(doc, TextBox1.Text)
             Tipo_docTableAdapter.Fill(GarrariaDataSet.tipo_doc)
@@ -439,6 +448,9 @@ Public Class Parametros
           End Try
         Case "ciudad"
           Dim ciu As String = InputBox("Digite el nuevo valor", "Editar Ciudad", "", -1, -1)
+          If ciu = "" Then
+            ciu = TextBox1.Text
+          End If
           Try
             CiudadTableAdapter.ActualizarCiudad(ciu, TextBox1.Text)
             CiudadTableAdapter.Fill(GarrariaDataSet.ciudad)
@@ -476,6 +488,9 @@ Public Class Parametros
           End Try
         Case "documento"
           Dim doc As String = InputBox("Digite el nuevo valor", "Editar Documento", "", -1, -1)
+          If doc = "" Then
+            doc = TextBox1.Text
+          End If
           Try
             DocumentoTableAdapter.ActualizarDocumento(doc, TextBox1.Text)
             DocumentoTableAdapter.Fill(GarrariaDataSet.documento)
