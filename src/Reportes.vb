@@ -34,6 +34,7 @@ Public Class Reportes
             GridView2.ActiveFilterString = "[EMPRESA] = '" & Replace(Principal.BarEmpresa.Caption, "'", "''") & "'"
             ' This grid is narrowed by site rather than by company.
             GridView3.ActiveFilterString = "[sede] = '" & Replace(Principal.BarSede.Caption, "'", "''") & "'"
+            GridView4.ActiveFilterString = "[EMPRESA] = '" & Replace(Principal.BarEmpresa.Caption, "'", "''") & "'"
             GridView5.ActiveFilterString = "[EMPRESA] = '" & Replace(Principal.BarEmpresa.Caption, "'", "''") & "'"
             GridView6.ActiveFilterString = "[EMPRESA] = '" & Replace(Principal.BarEmpresa.Caption, "'", "''") & "'"
 
