@@ -91,7 +91,7 @@ Partial Class Turnos
         '
         'SchedulerStorage1
         '
-        Me.SchedulerStorage1.AppointmentDependencies.DataSource = Me.AppointmentsBindingSource
+        Me.SchedulerStorage1.AppointmentDependencies.DataSource = Nothing
         Me.SchedulerStorage1.AppointmentDependencies.Mappings.DependentId = "StartDate"
         Me.SchedulerStorage1.AppointmentDependencies.Mappings.ParentId = "ID"
         Me.SchedulerStorage1.AppointmentDependencies.Mappings.Type = "Type"
