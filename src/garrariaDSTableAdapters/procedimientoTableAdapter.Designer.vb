@@ -158,14 +158,14 @@ Namespace garrariaDSTableAdapters
             tableMapping.ColumnMappings.Add("genero", "genero")
             tableMapping.ColumnMappings.Add("dia", "dia")
             tableMapping.ColumnMappings.Add("mes", "mes")
-            tableMapping.ColumnMappings.Add("aÃ±o", "año")
+            tableMapping.ColumnMappings.Add("año", "año")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `procedimiento` (`paciente`, `edad`, `tubo`, `tecnica`, `fecha`, `hor"& _ 
                 "a`, `dosis`, `compresion`, `ctdivol`, `hvl`, `kv`, `mas`, `ma`, `fsd`, `fdd`, `d"& _ 
                 "pfc`, `empresa`, `sede`, `cups`, `unidades`, `magnitud`, `estado`, `motivo`, `do"& _ 
-                "cumento_pac`, `tipo_equipo`, `equipo`, `tecnologo`, `genero`, `dia`, `mes`, `aÃ±o`)"& _ 
+                "cumento_pac`, `tipo_equipo`, `equipo`, `tecnologo`, `genero`, `dia`, `mes`, `año`)"& _ 
                 " VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p"& _ 
                 "14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22, @p23, @p24, @p25, @p26, @p27"& _ 
                 ", @p28, @p29, @p30, @p31)"
@@ -414,7 +414,7 @@ Namespace garrariaDSTableAdapters
             param.DbType = Global.System.Data.DbType.[String]
             param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
             param.IsNullable = true
-            param.SourceColumn = "aÃ±o"
+            param.SourceColumn = "año"
             param.SourceVersion = Global.System.Data.DataRowVersion.Current
             Me._adapter.InsertCommand.Parameters.Add(param)
         End Sub
