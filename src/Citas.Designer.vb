@@ -93,7 +93,7 @@ Partial Class Citas
         '
         'SchedulerStorage1
         '
-        Me.SchedulerStorage1.AppointmentDependencies.DataSource = Me.AppointmentsBindingSource
+        Me.SchedulerStorage1.AppointmentDependencies.DataSource = Nothing
         Me.SchedulerStorage1.AppointmentDependencies.Mappings.DependentId = "StartDate"
         Me.SchedulerStorage1.AppointmentDependencies.Mappings.ParentId = "ID"
         Me.SchedulerStorage1.AppointmentDependencies.Mappings.Type = "Type"
