@@ -2,6 +2,7 @@ Imports DevExpress.XtraGrid.Views.Base
 
 Public Class NuevoEquipo
     Dim nombre As String
+    Dim guardado As Boolean
     Private Sub NuevoEquipo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Cups_equiposTableAdapter.Fill(Me.GarrariaDataSet.cups_equipos)
         Me.Codigos_cupsTableAdapter.Fill(Me.GarrariaDataSet.codigos_cups)
@@ -49,12 +50,14 @@ Public Class NuevoEquipo
         Try
             ' Label10 must hold an integer, or CInt throws and the Catch shows the error.
             Me.EquipoTableAdapter.ActualizarEquipo(n, Me.TextBox1.Text, Me.TextBox3.Text, Me.TextBox2.Text, Me.TextBox5.Text, Me.TextBox4.Text, Me.ComboBox3.Text, Me.ComboBox4.Text, CInt(Me.Label10.Text))
+            guardado = True
             Me.EquipoTableAdapter.Fill(Me.GarrariaDataSet.equipo)
 
             Equipos.EquipoTableAdapter.Fill(Equipos.GarrariaDataSet.equipo)
             Equipos.GridView1.RefreshData()
             MsgBox("Equipo editado correctamente", vbInformation, "Editar Equipo")
         Catch ex As Exception
+            guardado = False
             MsgBox(ex.ToString, vbCritical, "Error")
         End Try
     End Sub
@@ -86,8 +89,8 @@ Public Class NuevoEquipo
             Me.Close()
         Else
             Editar()
-            ' Editar catches its own errors, so the form closes even when the update failed.
-            Me.Close()
+            ' Editar catches its own errors, so the form only closes when the update succeeded.
+            If guardado Then Me.Close()
         End If
     End Sub
 
