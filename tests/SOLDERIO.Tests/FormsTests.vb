@@ -216,6 +216,9 @@ Public Class FormsTests
                   Pump()
                   Assert.Equal({"Clinica Sur", "Sede Norte"}, {Ctl(Of ComboBox)(nn, "ComboBox5").Text, Ctl(Of ComboBox)(nn, "ComboBox4").Text})
                   Ctl(Of TextBox)(nn, "TextBox1").Text = "Licencia de funcionamiento"
+                  ' Without an alert date the insert fails, and Guardar y Cerrar keeps the form with what was typed.
+                  Assert.Single(CloseMessages(Sub() ClickItem(nn, "BarButtonItem2")))
+                  Assert.False(nn.IsDisposed)
                   CloseMessages(Sub() ClickItem(nn, "BarButtonItem5"), DialogResult.OK, "05/02/2025") ' dd/mm/yyyy, as the prompt asks
                   Assert.Empty(CloseMessages(Sub() ClickItem(nn, "BarButtonItem1")))
               End Sub)
@@ -304,6 +307,33 @@ Public Class FormsTests
         turnos.Fill(t)
         Assert.Equal({"Luis Paz 07:00 13:00", "Ana Ruiz " & #8:00:00 AM#.ToShortTimeString() & " " & #4:00:00 PM#.ToShortTimeString()},
                      t.Rows.Cast(Of DataRow)().Select(Function(r) r("tecnico") & " " & r("hora_inicio") & " " & r("hora_fin")))
+    End Sub
+
+    ' Picking Luis Paz, who has a shift today, and then Ana Ruiz looks up Ana's shifts, so saving
+    ' adds hers and leaves his as it was.
+    <Fact>
+    Public Sub NuevoTur_PickingAnotherTechnologist_KeepsTheFirstOnesShift()
+        FreshDatabase()
+        For Each nombre In {"Ana Ruiz", "Luis Paz"}
+            Dim partes = nombre.Split(" "c)
+            DataLayerTests.Seed("INSERT INTO usuario (usuario, [password], rol, empresa, sede, nombre, apellido) VALUES (?, ?, ?, ?, ?, ?, ?)",
+                                partes(0).ToLower(), "1", "TECNOLOGO", "Clínica Prueba", "Norte", partes(0), partes(1))
+        Next
+        Dim turnos As New SOLDERIO.garrariaDataSetTableAdapters.turnoTableAdapter()
+        turnos.AgregarTurno(Now.ToShortDateString(), "07:00", "13:00", "Luis Paz", "RX ACME M1 S-100", "Norte")
+        RunUi(Sub()
+                  Dim nt = DefaultForm(Of SOLDERIO.NuevoTur)()
+                  nt.Show()
+                  Pump()
+                  For Each posicion In {1, 0}
+                      Ctl(Of BindingSource)(nt, "UsuarioBindingSource").Position = posicion
+                      CallMember(nt, "GridView1_Click", Nothing, EventArgs.Empty)
+                  Next
+                  Assert.Equal({"Turno agregado correctamente"}, CloseMessages(Sub() ClickItem(nt, "BarButtonItem1")))
+              End Sub)
+        Dim t As New SOLDERIO.garrariaDataSet.turnoDataTable()
+        turnos.Fill(t)
+        Assert.Equal({"Luis Paz", "Ana Ruiz"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("tecnico")))
     End Sub
 
     ' No licencia row may be made (the licence stays in force), so the fresh table is listed empty.

@@ -95,10 +95,18 @@ Public Class GridTests
     Public Sub ReportExportsFilteredGroupedXlsxAndPdf()
         Dim dir = FreshDatabase()
         Dim xlsx = Path.Combine(dir, "informe.xlsx"), pdf = Path.Combine(dir, "informe.pdf")
+        Dim equipos As New SOLDERIO.garrariaDataSetTableAdapters.equipoTableAdapter()
+        equipos.AgregarEquipo("RX ACME M1 S-1", "S-1", "SALA 1", "M1", "ACME", "RX", "NORTE", "", "ACME")
+        equipos.AgregarEquipo("RX BETA M9 S-9", "S-9", "SALA 9", "M9", "BETA", "RX", "NORTE", "", "O'NEIL")
         RunUi(Sub()
                   SetCaption("BarRol", "COORDINADOR") : SetCaption("BarEmpresa", "ACME") : SetCaption("BarSede", "NORTE")
                   Dim rep = SOLDERIO.Reportes.Instance()
                   rep.Show() : Pump()
+                  ' REPORTE DE EQUIPOS lists the coordinator's company only.
+                  ClickItem(rep, "BarButtonItem4") : Pump()
+                  Dim unidades = GridCells(Ctl(Of Control)(rep, "GridControl4"))
+                  Assert.Contains("SALA 1", unidades)
+                  Assert.DoesNotContain("SALA 9", unidades)
                   ' REPORTE COMPARATIVO DE TECNOLOGO: filtered by site, grouped by five columns, dosis "f2", average summaries.
                   Dim g3 = CType(rep.Controls.Find("GridControl3", True)(0), DevExpress.XtraGrid.GridControl)
                   Dim t = CType(CType(g3.DataSource, BindingSource).DataSource, DataSet).Tables("procedimiento")

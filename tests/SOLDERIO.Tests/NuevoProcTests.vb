@@ -149,6 +149,9 @@ Public Class NuevoProcTests
                   Assert.True(Ctl(Of Control)(f, "TextBox6").Visible And Ctl(Of Control)(f, "TextBox7").Visible)
                   Assert.False(Ctl(Of Control)(f, "TextBox2").Visible Or Ctl(Of Control)(f, "GroupBox2").Visible)
                   Assert.Empty(Calcular(f, "TextBox1", "120", "TextBox3", "200", "TextBox4", "2", "TextBox6", "12,5", "TextBox7", "450"))
+                  ' Without a reason nothing is saved and both choices stay open.
+                  Assert.Single(CloseMessages(Sub() ClickItem(f, "BarButtonItem2")))
+                  Assert.True(Ctl(Of DevExpress.XtraBars.BarItem)(f, "BarButtonItem1").Enabled)
                   Dim msgs = CloseMessages(Sub() ClickItem(f, "BarButtonItem2"), DialogResult.OK, "Movimiento del paciente")
                   Assert.Equal("Repetición de procedimiento guardada correctamente", msgs.Last())
               End Sub)
@@ -193,7 +196,13 @@ Public Class NuevoProcTests
                   Assert.Equal(nacimiento, CDate(Ctl(Of Control)(proc, "Label77").Text).Date)
                   Assert.Equal("F", Ctl(Of Control)(proc, "Label146").Text)
                   Assert.True(Ctl(Of Control)(proc, "Label146").Visible)
+                  ' The document itself can be corrected: the row is found by the one it was looked up with.
+                  Ctl(Of TextBox)(pac, "TextBox1").Text = "1234"
+                  ClickItem(pac, "BarButtonItem5")
               End Sub)
+        Dim t As New SOLDERIO.garrariaDataSet.pacienteDataTable()
+        Call New SOLDERIO.garrariaDataSetTableAdapters.pacienteTableAdapter().Fill(t)
+        Assert.Equal("1234 LUISA DIAZ", t.Rows.Cast(Of DataRow)().Select(Function(r) r("documento") & " " & r("nombre")).Single())
     End Sub
 
     ' A technologist sees only NuevoProc; its "Nuevo Turno" opens NewTurno inside the main window.
