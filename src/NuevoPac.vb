@@ -19,8 +19,8 @@ Public Class NuevoPac
         BarButtonItem1.Enabled = False
         BarButtonItem2.Enabled = False
         BarButtonItem3.Enabled = False
-        Dim nombre As String = InputBox("Digite el número de documento que quiere consultar", "Consultar Documento", "")
-        If nombre = "" Then
+        Dim documento As String = InputBox("Digite el número de documento que quiere consultar", "Consultar Documento", "")
+        If documento = "" Then
             BarButtonItem1.Enabled = True
             BarButtonItem2.Enabled = True
             BarButtonItem3.Enabled = True
@@ -28,7 +28,7 @@ Public Class NuevoPac
         Else
             ' Labels 5 to 10 are bound to PacienteBindingSource, so they show the row loaded here.
             ' The editors below are copied from those labels, so this call must come first.
-            Me.PacienteTableAdapter.ConsultarPaciente(Me.GarrariaDataSet.paciente, nombre)
+            Me.PacienteTableAdapter.ConsultarPaciente(Me.GarrariaDataSet.paciente, documento)
             ComboBox1.Text = Label5.Text
             NuevoProc.Label75.Text = Label6.Text
             TextBox1.Text = Label6.Text

@@ -22,11 +22,9 @@ Public Class NuevoTur
         Resumen()
     End Sub
     Private Sub Resumen()
-        Dim String1 As String
-        String1 = "Programación para " + Label4.Text + " " + Label7.Text +
+        Label3.Text = "Programación para " + Label4.Text + " " + Label7.Text +
             " el día " + DateTimePicker1.Value.ToShortDateString + " desde las " +
             TextEdit1.Time.ToShortTimeString + " hasta las " + TimeEdit1.Time.ToShortTimeString + " en el equipo " + ComboBox1.Text
-        Label3.Text = String1
     End Sub
 
     ''' <summary>
