@@ -199,8 +199,6 @@ Public Class NuevoTubo
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Cancelling or clearing an InputBox keeps the variable's previous value. Values
-        ' already entered earlier in the same click are kept.
         vara1 = PedirValor("Introduzca el valor de la variable A para el Anodo Filtro MO/MO", "Variable A MO/MO", vara1)
         varb1 = PedirValor("Introduzca el valor de la variable B para el Anodo Filtro MO/MO", "Variable B MO/MO", varb1)
         varc1 = PedirValor("Introduzca el valor de la variable C para el Anodo Filtro MO/MO", "Variable C MO/MO", varc1)
@@ -209,6 +207,8 @@ Public Class NuevoTubo
 
     End Sub
 
+    ' Used by all six anode/filter buttons. A cancelled, cleared or non-numeric answer keeps the
+    ' variable's previous value; values already entered earlier in the same click are kept.
     Private Function PedirValor(ByVal mensaje As String, ByVal titulo As String, ByVal actual As Decimal) As Decimal
         Dim valor As Decimal
         If Decimal.TryParse(InputBox(mensaje, titulo, "0"), valor) Then Return valor
