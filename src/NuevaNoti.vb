@@ -9,9 +9,9 @@ Public Class NuevaNoti
         guardado = False
         Try
             ' The alert date is read back from Label11's text, so CDate must be able to parse it
-            ' under the current culture. The ToShortDateString and CDate round trip drops the time
-            ' part of both calendar dates.
-            NotificacionTableAdapter.AgregarNoti(ComboBox1.Text, TextBox1.Text, CDate(CalendarControl1.DateTime.ToShortDateString), CDate(CalendarControl2.DateTime.ToShortDateString), CDate(Label11.Text), ComboBox5.Text, ComboBox4.Text, ComboBox2.Text, TextEdit1.Text, "")
+            ' under the current culture; an empty label (no alert set) saves none. The
+            ' ToShortDateString and CDate round trip drops the time part of both calendar dates.
+            NotificacionTableAdapter.AgregarNoti(ComboBox1.Text, TextBox1.Text, CDate(CalendarControl1.DateTime.ToShortDateString), CDate(CalendarControl2.DateTime.ToShortDateString), If(Label11.Text = "", CType(Nothing, Date?), CDate(Label11.Text)), ComboBox5.Text, ComboBox4.Text, ComboBox2.Text, TextEdit1.Text, "")
             guardado = True
 
         Catch ex As Exception
@@ -21,8 +21,9 @@ Public Class NuevaNoti
 
     Private Sub Limpiar()
         ComboBox1.Text = ""
-        ComboBox4.Text = ""
-        ComboBox5.Text = ""
+        ' The company and site that the role fixes (the boxes are then disabled) stay as they are.
+        If ComboBox4.Enabled Then ComboBox4.Text = ""
+        If ComboBox5.Enabled Then ComboBox5.Text = ""
         ComboBox2.Text = ""
         TextBox1.Text = ""
         TextEdit1.Text = ""

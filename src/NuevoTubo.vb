@@ -7,8 +7,8 @@ Imports System.Data.Common
 ''' </summary>
 Public Class NuevoTubo
     ''' <summary>
-    ''' Per-anode A to E values start at zero and stay zero unless their anode/filter button is
-    ''' pressed before saving.
+    ''' Per-anode A to E values start at zero, or at the stored values of the tube being edited, and
+    ''' change only when their anode/filter button is pressed before saving.
     ''' </summary>
     Dim vara As Decimal, varb As Decimal, varc As Decimal, fdd As Decimal, bsf As Decimal, dpfc As Decimal, sid As Decimal, vacio As Decimal, vara1 As Decimal, varb1 As Decimal, varc1 As Decimal
     Dim vara2 As Decimal, varb2 As Decimal, varc2 As Decimal, vara3 As Decimal, varb3 As Decimal, varc3 As Decimal, vara4 As Decimal, varb4 As Decimal, varc4 As Decimal
@@ -86,6 +86,54 @@ Public Class NuevoTubo
             guardado = False
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "Error")
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Tubos puts the Id of the tube to edit in Label17, after Load has filled the tubes. Its stored
+    ''' values are loaded into the boxes and the per-anode values, so what the user does not change
+    ''' is saved as it was and not as zero.
+    ''' </summary>
+    Private Sub Label17_TextChanged(sender As Object, e As EventArgs) Handles Label17.TextChanged
+        Dim t = GarrariaDataSet.tubo.FirstOrDefault(Function(r) r("Id").ToString() = Label17.Text)
+        If t Is Nothing Then Return
+        Dim v = Function(campo As String) If(IsDBNull(t(campo)), 0D, CDec(t(campo)))
+        TextBox6.Text = v("var_a").ToString()
+        TextBox4.Text = v("var_b").ToString()
+        TextBox5.Text = v("var_c").ToString()
+        TextBox8.Text = v("fdd").ToString()
+        TextBox3.Text = v("dpfc").ToString()
+        TextBox7.Text = v("bsf").ToString()
+        TextBox9.Text = v("sid").ToString()
+        vara1 = v("vara1")
+        varb1 = v("varb1")
+        varc1 = v("varc1")
+        vard1 = v("vard1")
+        vare1 = v("vare1")
+        vara2 = v("vara2")
+        varb2 = v("varb2")
+        varc2 = v("varc2")
+        vard2 = v("vard2")
+        vare2 = v("vare2")
+        vara3 = v("vara3")
+        varb3 = v("varb3")
+        varc3 = v("varc3")
+        vard3 = v("vard3")
+        vare3 = v("vare3")
+        vara4 = v("vara4")
+        varb4 = v("varb4")
+        varc4 = v("varc4")
+        vard4 = v("vard4")
+        vare4 = v("vare4")
+        vara5 = v("vara5")
+        varb5 = v("varb5")
+        varc5 = v("varc5")
+        vard5 = v("vard5")
+        vare5 = v("vare5")
+        vara6 = v("vara6")
+        varb6 = v("varb6")
+        varc6 = v("varc6")
+        vard6 = v("vard6")
+        vare6 = v("vare6")
     End Sub
 
     ''' <summary>

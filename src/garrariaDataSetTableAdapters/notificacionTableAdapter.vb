@@ -20,7 +20,7 @@ Namespace garrariaDataSetTableAdapters
             Return Me.Llenar(0, dataTable)
         End Function
 
-        Public Overloads Overridable Function AgregarNoti(ByVal documento As String, ByVal nombre As String, ByVal fecha_emision As Date, ByVal fecha_caducidad As Date, ByVal fecha_alerta As Date, ByVal empresa As String, ByVal sede As String, ByVal tubo As String, ByVal ruta As String, ByVal estado As String) As Integer
+        Public Overloads Overridable Function AgregarNoti(ByVal documento As String, ByVal nombre As String, ByVal fecha_emision As Date, ByVal fecha_caducidad As Date, ByVal fecha_alerta As Global.System.Nullable(Of Date), ByVal empresa As String, ByVal sede As String, ByVal tubo As String, ByVal ruta As String, ByVal estado As String) As Integer
             Return Me.Ejecutar(1, documento, nombre, fecha_emision, fecha_caducidad, fecha_alerta, empresa, sede, tubo, ruta, estado)
         End Function
 

@@ -172,7 +172,8 @@ Public Class FormsTests
         Assert.Equal({"871121 RADIOGRAFIA DE TORAX", "871121 RADIOGRAFIA DE TORAX"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("cod_cup") & " " & r("desc_cup")))
     End Sub
 
-    ' Editing a tube's model keeps its brand and unit, which are not the first in their lists.
+    ' Editing a tube's model keeps its brand and unit, which are not the first in their lists, and
+    ' its stored calibration values.
     <Fact>
     Public Sub Tubos_Edit_KeepsBrandAndUnit()
         FreshDatabase()
@@ -183,8 +184,8 @@ Public Class FormsTests
         equipos.AgregarEquipo("RX BETA M2 S-2", "S-2", "Sala 2", "M2", "BETA", "RX", "Norte", "", "Clinica Sur")
         Dim tubos As New SOLDERIO.garrariaDataSetTableAdapters.tuboTableAdapter()
         tubos.AgregarTubo("T-2", "MX1", 0.0001D, 0.001D, 0.01D, 0, 0, 0, 60D, 1.35D, 20D, "BETA", "RX BETA M2 S-2", 65D, "BETA MX1 T-2",
-            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
-            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+            Nothing, Nothing, Nothing, 0.0002D, 0.003D, 0.04D, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
+            Nothing, Nothing, 0.01D, 0.1D, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         RunUi(Sub()
                   Dim tb = SOLDERIO.Tubos.Instance()
                   tb.Show() : Pump()
@@ -198,9 +199,11 @@ Public Class FormsTests
         Dim t As New SOLDERIO.garrariaDataSet.tuboDataTable()
         tubos.Fill(t)
         Assert.Equal("BETA MX2 T-2|BETA|RX BETA M2 S-2", t.Rows.Cast(Of DataRow)().Select(Function(r) r("nombre") & "|" & r("marca") & "|" & r("equipo")).Single())
+        Dim kept = t.Rows(0)
+        Assert.Equal({0.0001F, 60.0F, 1.35F, 20.0F, 65.0F, 0.0002F, 0.003F, 0.04F, 0.01F, 0.1F}, {kept("var_a"), kept("fdd"), kept("bsf"), kept("dpfc"), kept("sid"), kept("vara2"), kept("varb2"), kept("varc2"), kept("vard2"), kept("vare2")})
     End Sub
 
-    ' A COORDINADOR of the company's second site gets that site fixed, and the notification is saved with it.
+    ' A COORDINADOR of the company's second site gets that site fixed, and each notification is saved with it.
     <Fact>
     Public Sub NuevaNoti_Coordinador_SavesOwnSite()
         FreshDatabase()
@@ -216,17 +219,25 @@ Public Class FormsTests
                   Pump()
                   Assert.Equal({"Clinica Sur", "Sede Norte"}, {Ctl(Of ComboBox)(nn, "ComboBox5").Text, Ctl(Of ComboBox)(nn, "ComboBox4").Text})
                   Ctl(Of TextBox)(nn, "TextBox1").Text = "Licencia de funcionamiento"
-                  ' Without an alert date the insert fails, and Guardar y Cerrar keeps the form with what was typed.
+                  ' With an alert date that does not exist the insert fails, and Guardar y Cerrar keeps the form with what was typed.
+                  CloseMessages(Sub() ClickItem(nn, "BarButtonItem5"), DialogResult.OK, "31/02/2025")
                   Assert.Single(CloseMessages(Sub() ClickItem(nn, "BarButtonItem2")))
                   Assert.False(nn.IsDisposed)
                   CloseMessages(Sub() ClickItem(nn, "BarButtonItem5"), DialogResult.OK, "05/02/2025") ' dd/mm/yyyy, as the prompt asks
-                  Assert.Empty(CloseMessages(Sub() ClickItem(nn, "BarButtonItem1")))
+                  Assert.Empty(CloseMessages(Sub() ClickItem(nn, "BarButtonItem3"))) ' Guardar y Agregar clears the form, but not the fixed company and site
+                  ' The alert is optional: with none set the notification is saved without one.
+                  Ctl(Of TextBox)(nn, "TextBox1").Text = "Licencia de funcionamiento"
+                  Assert.Empty(CloseMessages(Sub() ClickItem(nn, "BarButtonItem2")))
+                  Assert.True(nn.IsDisposed)
               End Sub)
         Dim t As New SOLDERIO.garrariaDataSet.notificacionDataTable()
         Call New SOLDERIO.garrariaDataSetTableAdapters.notificacionTableAdapter().Fill(t)
-        Dim r = t.Rows.Cast(Of DataRow)().Single()
-        Assert.Equal({"Licencia de funcionamiento", "Clinica Sur", "Sede Norte"}, {r("nombre"), r("empresa"), r("sede")})
-        Assert.Equal(New Date(2025, 2, 5), CDate(r("fecha_alerta")))
+        For Each r As DataRow In t.Rows
+            Assert.Equal({"Licencia de funcionamiento", "Clinica Sur", "Sede Norte"}, {r("nombre"), r("empresa"), r("sede")})
+        Next
+        Assert.Equal(2, t.Rows.Count)
+        Assert.Equal(New Date(2025, 2, 5), CDate(t.Rows(0)("fecha_alerta")))
+        Assert.True(IsDBNull(t.Rows(1)("fecha_alerta")))
     End Sub
 
     ' "Abrir Documento" hands the focused notification's path to the desktop's opener (xdg-open,
